@@ -1,0 +1,2 @@
+Partial Class Form1
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class Form1
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class Form2
+End Class
