@@ -39,7 +39,7 @@ Partial Public Class E203
     Friend WithEvents キャッチフレーズ3 As System.Windows.Forms.DataGridViewTextBoxColumn
 
     ' 保存ボタンクリック
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         ' チェック
         Dim result As String = CheckFormOfEmployee()
@@ -63,7 +63,7 @@ Partial Public Class E203
         End If
 
         ' Sql文作成（接続している社員情報を上書き）
-        Dim sql As String = "UPDATE employee SET ID = ?, 氏名 = ?, 会社名 = ?, 支店名 = ?, パスワード = ?, 郵便番号 = ? , 住所 = ?, TEL = ?, FAX = ?, Email = ?, " & _
+        Dim sql As String = "UPDATE employee SET ID = ?, 氏名 = ?, 会社名 = ?, 支店名 = ?, パスワード = ?, 郵便番号 = ? , 住所 = ?, TEL = ?, FAX = ?, 携帯番号 = ?, Email = ?, " & _
                             "秘密の質問（質問） = ?, 秘密の質問（回答） = ?, 更新日 = now() WHERE pk = ?"
 
         ' Values are added in the order of the ? placeholders in the SQL, and the last one fills
@@ -79,6 +79,7 @@ Partial Public Class E203
         args.Add(TextBox22.Text)
         args.Add(TextBox23.Text)
         args.Add(TextBox24.Text)
+        args.Add(TextBox25.Text)
         ' Stores the position of the chosen secret question, not its text, and -1 when nothing is
         ' chosen. Reordering the ComboBox5 items changes the meaning of saved values.
         args.Add(ComboBox5.SelectedIndex)
@@ -102,7 +103,7 @@ Partial Public Class E203
         AccessDB.Disconnect()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
         ' チェック
         Dim result As String = CheckFormOfClient()
@@ -164,7 +165,7 @@ Partial Public Class E203
     End Sub
 
     '検索クリア
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim ret As DialogResult = MessageBox.Show("検索条件をクリアします。よろしいですか？", "e-提案書", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If ret = Windows.Forms.DialogResult.Yes Then
             ' Only the search boxes are cleared. The grid keeps its rows until the next search.
@@ -256,13 +257,13 @@ Partial Public Class E203
     End Function
 
     ' 検索
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         ' Passes True so that an empty result is reported to the user.
         searchClientData(True)
     End Sub
 
     ' 削除
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         ' This guarantees at least one placeholder below, so the IN list is never empty.
         If DataGridView2.SelectedRows.Count = 0 Then
             MessageBox.Show("削除する顧客情報を選択してください。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -313,7 +314,7 @@ Partial Public Class E203
 
 
     ' 登録
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
 
         ' チェック
         Dim result As String = CheckFormOfClient()
@@ -388,7 +389,7 @@ Partial Public Class E203
 
 
     ' 保存 製品設定
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
 
         ' チェック
@@ -512,7 +513,7 @@ Partial Public Class E203
     End Sub
 
     ' 商品画像参照
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
 
         ' OpenFIleDialogのインスタンスを作成
         Dim ofd As New OpenFileDialog()
@@ -543,7 +544,7 @@ Partial Public Class E203
     End Sub
 
     ' 商品削除
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         If DataGridView3.SelectedRows.Count = 0 Then
             MessageBox.Show("削除する商品情報を選択してください。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return
@@ -599,7 +600,7 @@ Partial Public Class E203
     End Sub
 
     ' 製品設定 登録
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
 
         ' チェック
         Dim result As String = CheckFormOfProduct()
@@ -706,7 +707,7 @@ Partial Public Class E203
 
 
     ' 提案領域のコンボボックス変更時
-    Private Sub comboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs)
+    Private Sub comboBox1_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles ComboBox1.SelectionChangeCommitted
         ' A blank proposal area is ignored, and the product list is not reloaded.
         If ComboBox1.SelectedItem.ToString().Trim().Length = 0 Then
             Return
@@ -714,6 +715,94 @@ Partial Public Class E203
 
         searchProductData(True)
 
+    End Sub
+
+    ''' <summary>
+    ''' Reloads DataGridView3 with the products of the proposal area chosen in ComboBox1. As in
+    ''' searchClientData, only reload shows the "no data" message.
+    ''' </summary>
+    Private Function searchProductData(ByVal reload As Boolean) As Boolean
+
+        If Not AccessDB.Connect Then
+            MsgBox("DBの接続が失敗しました")
+            Return True
+        End If
+
+        ' Sql文作成（選択された提案領域の商品一覧取得）
+        Dim sql As String = "SELECT pk, 商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3 FROM product WHERE 提案領域 = ? ORDER BY pk ASC"
+        Dim args As New ArrayList
+        args.Add(ComboBox1.SelectedItem.ToString())
+
+        ' 取得処理実行
+        Try
+            Dim dataTable As DataTable = AccessDB.GetDataset(sql, args)
+            If Not dataTable Is Nothing Then
+                DataGridView3.Rows.Clear()
+                If dataTable.Rows.Count() Then
+                    ' Column order is name, area, image path, image name, three catch phrases, pk.
+                    ' The update and delete handlers read pk from Cells(7).
+                    For i = 0 To dataTable.Rows.Count() - 1
+                        DataGridView3.Rows.Add(dataTable.Rows(i).Item("商品名"), dataTable.Rows(i).Item("提案領域"), dataTable.Rows(i).Item("画像"),
+                                               dataTable.Rows(i).Item("画像名称"), dataTable.Rows(i).Item("キャッチフレーズ1"),
+                                               dataTable.Rows(i).Item("キャッチフレーズ2"), dataTable.Rows(i).Item("キャッチフレーズ3"), dataTable.Rows(i).Item("pk"))
+                    Next
+                ElseIf reload Then
+                    MessageBox.Show("該当データはありませんでした。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                End If
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+        ' DB閉じる
+        AccessDB.Disconnect()
+
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Returns the message for the first empty required field of the product, or an empty string.
+    ''' </summary>
+    Private Function CheckFormOfProduct() As String
+
+        Dim result As String = ""
+        If TextBox43.Text.Trim().Length = 0 Then
+            result = "「商品名」を入力してください。"
+        ElseIf ComboBox1.SelectedItem Is Nothing Then
+            result = "「提案領域」を選択してください。"
+        ElseIf TextBox38.Text.Trim().Length = 0 OrElse TextBox42.Text.Trim().Length = 0 Then
+            result = "「画像」を選択してください。"
+        End If
+
+        Return result
+    End Function
+
+    ' 顧客一覧の行選択：入力欄と変更対象の顧客IDをセット
+    Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex < 0 Then
+            Return
+        End If
+        Dim row As DataGridViewRow = DataGridView2.Rows(e.RowIndex)
+        TextBox60.Text = row.Cells(0).Value.ToString()
+        TextBox61.Text = row.Cells(1).Value.ToString()
+        TextBox62.Text = row.Cells(2).Value.ToString()
+        clientId = row.Cells(3).Value.ToString()
+    End Sub
+
+    ' 商品一覧の行選択：入力欄、プレビューと変更対象の商品IDをセット
+    Private Sub DataGridView3_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellClick
+        If e.RowIndex < 0 Then
+            Return
+        End If
+        Dim row As DataGridViewRow = DataGridView3.Rows(e.RowIndex)
+        TextBox43.Text = row.Cells(0).Value.ToString()
+        TextBox38.Text = row.Cells(2).Value.ToString()
+        PictureBox1.ImageLocation = System.Environment.CurrentDirectory & TextBox38.Text.Replace("\"c, Path.DirectorySeparatorChar)
+        TextBox42.Text = row.Cells(3).Value.ToString()
+        TextBox41.Text = row.Cells(4).Value.ToString()
+        TextBox40.Text = row.Cells(5).Value.ToString()
+        TextBox39.Text = row.Cells(6).Value.ToString()
+        productId = row.Cells(7).Value.ToString()
     End Sub
 
 End Class

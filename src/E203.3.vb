@@ -6,7 +6,7 @@ Partial Class E203
 
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         If DataGridView1.SelectedRows.Count() <> 0 Then
 

@@ -179,7 +179,7 @@ Partial Public Class E203
         Return True
     End Function
 
-    Private Sub TabControl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.Click
         Select Case TabControl1.SelectedIndex
             Case 0
             ' Opening the profile tab rereads the employee from the database each time, so unsaved
@@ -189,7 +189,7 @@ Partial Public Class E203
                 getEmployeeData()
         End Select
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         '  顧客一覧から顧客を選択しないで、詳細画面(顧客情報)を表示する場合は新規追加
         Dim form204 As New E204
         ' With no project selected, the detail dialog opens for a new entry.
@@ -198,7 +198,7 @@ Partial Public Class E203
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         '   詳細ボタンには選択されている顧客の顧客ID(pk)をプロパティにセットして詳細画面(顧客画面)を表示する
         If (Me.DataGridView1.SelectedRows.Count = 1) Then
             ' The row is copied into the shared E204.projectData before the dialog is created,
@@ -264,7 +264,7 @@ Partial Public Class E203
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim dlgResult As DialogResult
         dlgResult = MessageBox.Show("検索条件をクリアします。よろしいですか？", "e-提案書", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' Only a Yes answer clears the filter fields. The list is not refreshed until the next
@@ -482,7 +482,7 @@ Partial Public Class E203
 
         Return True
     End Function
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         searchProjectData(True)
     End Sub
     ''' <summary>

@@ -710,4 +710,129 @@ Partial Public Class E206
 
         Return True
     End Function
+
+    '次候補：問題点（Button16）、ニーズ（Button26）、導入メリット（Button46）を、Button55 と同じように入れ替える
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click, Button26.Click, Button46.Click
+        Dim group As GroupBox
+        Dim boxes() As CheckBox
+        Dim texts() As TextBox
+        Dim firstSlot As Integer
+        Select Case DirectCast(sender, Button).Name
+            Case "Button16"
+                group = Me.GroupBox21
+                boxes = {Me.CheckBox29, Me.CheckBox30, Me.CheckBox31, Me.CheckBox32, Me.CheckBox33}
+                texts = {Me.TextBox104, Me.TextBox105, Me.TextBox106, Me.TextBox107, Me.TextBox108}
+                firstSlot = 0
+            Case "Button46"
+                group = Me.GroupBox15
+                boxes = {Me.CheckBox34, Me.CheckBox35, Me.CheckBox36, Me.CheckBox37, Me.CheckBox38}
+                texts = {Me.TextBox109, Me.TextBox110, Me.TextBox111, Me.TextBox112, Me.TextBox113}
+                firstSlot = 5
+            Case Else
+                group = Me.GroupBox19
+                boxes = {Me.CheckBox42, Me.CheckBox43, Me.CheckBox44, Me.CheckBox45, Me.CheckBox46}
+                texts = {Me.TextBox114, Me.TextBox115, Me.TextBox116, Me.TextBox117, Me.TextBox118}
+                firstSlot = 10
+        End Select
+
+        Dim k As Integer = Array.FindIndex(boxes, Function(box) box.Checked)
+        If k < 0 Then
+            MessageBox.Show("入れ替える項目を選択してください。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        selectedScenarios(0) = group.Text  '要素
+        For i = 0 To 4
+            selectedScenarios(i + 1) = boxes(i).Text
+        Next
+        selectedScenarios(6) = Me.ComboBox2.SelectedItem.ToString
+
+        'シナリオ選択フォームを表示し、最初にチェックされている項目を選ばれた文に入れ替える
+        Dim E207Form = New E207
+        If E207Form.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim newScenario As New ScenarioData
+            newScenario.pk = selectedScenarios(8)
+            newScenario.sentence = selectedScenarios(7)
+            scenarioTable(firstSlot + k) = newScenario
+            boxes(k).Text = newScenario.sentence
+            texts(k).Text = newScenario.sentence
+        End If
+    End Sub
+
+    '商品の次候補：選ばれた商品を getProducts と同じ項目で読み込んで入れ替える
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
+        Dim boxes() As CheckBox = {Me.CheckBox39, Me.CheckBox40, Me.CheckBox41}
+        Dim texts() As TextBox = {Me.TextBox124, Me.TextBox125, Me.TextBox126}
+        Dim k As Integer = Array.FindIndex(boxes, Function(box) box.Checked)
+        If k < 0 Then
+            MessageBox.Show("入れ替える項目を選択してください。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+
+        selectedScenarios(0) = "商品"
+        For i = 0 To 2
+            selectedScenarios(i + 1) = boxes(i).Text
+        Next
+        selectedScenarios(6) = Me.ComboBox2.SelectedItem.ToString
+
+        Dim E207Form = New E207
+        If E207Form.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+            Exit Sub
+        End If
+
+        If Not AccessDB.Connect Then
+            MsgBox("DBの接続が失敗しました")
+            Exit Sub
+        End If
+        Dim params As New ArrayList()
+        params.Add(selectedScenarios(8))
+        Dim resultTable As DataTable = AccessDB.GetDataset("SELECT pk, 商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3 FROM product WHERE pk = ?", params)
+        AccessDB.Disconnect()
+        If resultTable Is Nothing OrElse resultTable.Rows.Count = 0 Then
+            Exit Sub
+        End If
+
+        Dim product As ProductData = New ProductData()
+        product.pk = resultTable.Rows(0)("pk")
+        product.name = resultTable.Rows(0)("商品名")
+        product.range = resultTable.Rows(0)("提案領域")
+        product.image = resultTable.Rows(0)("画像")
+        product.imageName = resultTable.Rows(0)("画像名称")
+        product.catch1 = resultTable.Rows(0)("キャッチフレーズ1")
+        product.catch2 = resultTable.Rows(0)("キャッチフレーズ2")
+        product.catch3 = resultTable.Rows(0)("キャッチフレーズ3")
+        productTable(k) = product
+        boxes(k).Text = product.name
+        texts(k).Text = product.name
+    End Sub
+
+    'はじめにの入替：選択画面(E207)で選んだ文を表示する
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        selectedScenarios(0) = "はじめに"
+        selectedScenarios(1) = Me.TextBox103.Text
+        For i = 2 To 5
+            selectedScenarios(i) = ""
+        Next
+        selectedScenarios(6) = Me.ComboBox2.SelectedItem.ToString
+
+        Dim E207Form = New E207
+        If E207Form.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Me.TextBox103.Text = selectedScenarios(7)
+        End If
+    End Sub
+
+    '次へ：次のタブへ進む。最後のタブでは「保存」として画面を閉じ、Form1_FormClosing で保存する
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Me.TabControl1.SelectedIndex < Me.TabControl1.TabCount - 1 Then
+            Me.TabControl1.SelectedIndex += 1
+            TabControl1_Click(Me.TabControl1, e)
+        Else
+            Me.Close()
+        End If
+    End Sub
+
+    '提案書出力
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        openPpt()
+    End Sub
 End Class

@@ -135,11 +135,10 @@ Partial Public Class E206
     'To Generate PowerPoint File
     Public Sub openPpt()
 
-        ' PowerPoint is created late-bound from its class id and cast to the interop type. The
+        ' PowerPoint is created late-bound from its ProgID and cast to the interop type. The
         ' instance is made visible before any file is opened, so it stays open and visible even
         ' when ComboBox3 holds none of the four template names.
-        Dim pptType As Type = Type.GetTypeFromCLSID(New Guid("91493441-5A91-11CF-8700-00AA0060263B"))
-        Dim pptApp As PowerPoint.Application = DirectCast(Activator.CreateInstance(pptType), PowerPoint.Application)
+        Dim pptApp As PowerPoint.Application = DirectCast(CreateObject("PowerPoint.Application"), PowerPoint.Application)
         pptApp.Visible = MsoTriState.msoTrue
         Dim pptPres As PowerPoint.Presentation
 

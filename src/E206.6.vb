@@ -921,7 +921,9 @@ Partial Public Class E206
         End If
 
         For i As Integer = 0 To 4
-            scenarioTable.Remove(i)
+            If New CheckBox() {CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5}(i).Checked Then
+                scenarioTable.Remove(i)
+            End If
             Select Case i
                 Case 0
                     If CheckBox1.Checked = True Then

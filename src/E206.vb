@@ -141,11 +141,17 @@ Partial Public Class E206
     Private didLoad As Boolean
 
     '画面遷移元シナリオ一覧
-    Private scenarioTable As Hashtable
+    Private scenarioTable As New Hashtable
 
     'ニーズ区別Table
-    Private needsTable As Hashtable
+    Private needsTable As New Hashtable
     '商品Table
-    Private productTable As Hashtable
+    Private productTable As New Hashtable
+
+    ''' <summary>
+    ''' Slots shared with E207: 0 the 分野 or 商品, 1 to 5 the entries in use, 6 the 提案領域, 7 and 8
+    ''' the chosen text and pk.
+    ''' </summary>
+    Public Shared selectedScenarios(8) As String
 
 End Class
