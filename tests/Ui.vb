@@ -59,12 +59,20 @@ Public Module Ui
         timer.Start()
     End Sub
 
+    ' A window is answered once it has been shown, so that its Load (which may open dialogs of its own) is over.
+    Private Function Shown(ByVal f As Form) As Boolean
+        Return CBool(GetType(Form).GetField("shown_raised", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+    End Function
+
     Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        If Environment.GetEnvironmentVariable("UIDEBUG") IsNot Nothing Then Console.Error.WriteLine("tick " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Visible & ":" & x.Modal)))
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If seen.Contains(f) OrElse Not f.Visible Then Continue For
+            If seen.Contains(f) OrElse Not f.Visible OrElse Not Shown(f) Then Continue For
             If expected.Count > 0 AndAlso expected.Peek().Key.Invoke(f) Then
                 seen.Add(f)
-                expected.Dequeue().Value.Invoke(f)
+                ' Run outside the tick, so that a window the handler opens gets its own ticks.
+                Dim handle As Action(Of Form) = expected.Dequeue().Value
+                f.BeginInvoke(New Action(Sub() handle(f)))
             ElseIf f.Modal OrElse IsMessageBox(f) Then
                 seen.Add(f)
                 problems.Add("unexpected window " & f.GetType().Name & " <" & If(IsMessageBox(f), MessageText(f), f.Text) & ">")
