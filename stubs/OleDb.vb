@@ -121,8 +121,15 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub Close()
             inner.Close()
         End Sub
+        ' As OLE DB gives it without key information: no column is a key or unique, so a loaded
+        ' table takes rows that repeat a joined table's key.
         Public Overrides Function GetSchemaTable() As DataTable
-            Return inner.GetSchemaTable()
+            Dim schema As DataTable = inner.GetSchemaTable()
+            For Each row As DataRow In schema.Rows
+                row("IsKey") = False
+                row("IsUnique") = False
+            Next
+            Return schema
         End Function
         Public Overrides ReadOnly Property Depth As Integer
             Get

@@ -10,7 +10,7 @@ Public Module Runner
         Dim passed As Integer = 0
         Dim failed As Integer = 0
         For Each t As Type In GetType(Runner).Assembly.GetTypes().Where(Function(x) x.Name.EndsWith("Tests")).OrderBy(Function(x) x.Name)
-            For Each m As MethodInfo In t.GetMethods(BindingFlags.Public Or BindingFlags.Static Or BindingFlags.DeclaredOnly)
+            For Each m As MethodInfo In t.GetMethods(BindingFlags.Public Or BindingFlags.Static Or BindingFlags.DeclaredOnly).Where(Function(x) x.ReturnType Is GetType(Void) AndAlso x.GetParameters().Length = 0)
                 Dim name As String = t.Name & "." & m.Name
                 If args.Length > 0 AndAlso Not name.Contains(args(0)) Then Continue For
                 Try
