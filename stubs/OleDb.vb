@@ -4,6 +4,7 @@
 ' SQLite as a function.
 Imports System.Data.Common
 Imports System.IO
+Imports System.Linq
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -82,8 +83,14 @@ Namespace Global.System.Data.OleDb
 
         ' Like OleDbType.VarChar, every value goes to the database as text; Nothing goes as NULL.
         Private Function Prepare() As SqliteCommand
+            ' As with Access, every "?" outside a quoted literal needs a value; parameters left over
+            ' from an earlier command text are not used.
+            Dim marks As Integer = CommandText.Split("'"c).Where(Function(part, i) i Mod 2 = 0).Sum(Function(part) part.Count(Function(c) c = "?"c))
+            If marks > Parameters.Count Then
+                Throw New InvalidOperationException("No value given for one or more required parameters.")
+            End If
             current = New SqliteCommand(CommandText, Connection.inner)
-            For Each p As OleDbParameter In Parameters
+            For Each p As OleDbParameter In Parameters.Take(marks)
                 If p.Value Is Nothing OrElse IsDBNull(p.Value) Then
                     current.Parameters.Add(New SqliteParameter() With {.Value = DBNull.Value})
                 Else

@@ -60,5 +60,8 @@ Public Class AccessDbTests
         Same("True", row("提案"), "a Boolean goes as its text")
         Same(3, row("進捗度"), "a numeric column keeps a number")
         Check(IsDBNull(row("内容")), "Nothing goes as NULL")
+        Check(AccessDB.Connect(), "connect")
+        Check(Not AccessDB.ExecuteSql("INSERT INTO client (会社名, 業種) VALUES (?, ?)", Args("青葉工業")), "a missing value fails the statement, as with Access")
+        Same(0, Scalar("SELECT COUNT(*) FROM client"), "nothing inserted")
     End Sub
 End Class
