@@ -1,8 +1,8 @@
 ' Stand-in for Microsoft.Office.Interop.PowerPoint and Microsoft.Office.Core.MsoTriState, which
 ' need PowerPoint itself. It keeps only the members that E206's openPpt calls and does the file
 ' work through DocumentFormat.OpenXml. With no PowerPoint window here, a presentation opened as
-' Untitled is a new copy of the template, written as a .pptx in the documents folder after every
-' change; the template itself is never written.
+' Untitled is a new copy of the template in the documents folder, and every change is written to
+' it as a .pptx; the template itself is never written.
 Imports System.IO
 Imports System.Linq
 Imports System.Runtime.InteropServices
@@ -35,15 +35,21 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
                 File.Copy(FileName, path)
                 Console.WriteLine("PowerPoint stand-in: the presentation is written to " & path)
             End If
-            Return New Presentation(PresentationDocument.Open(path, [ReadOnly] <> Microsoft.Office.Core.MsoTriState.msoTrue))
+            Return New Presentation(path)
         End Function
     End Class
 
+    ' The presentation is kept in memory, so the file is not held open between changes.
     Public Class Presentation
-        Friend ReadOnly document As PresentationDocument
+        Private ReadOnly path As String
+        Private ReadOnly stream As New MemoryStream
+        Private ReadOnly document As PresentationDocument
 
-        Friend Sub New(ByVal document As PresentationDocument)
-            Me.document = document
+        Friend Sub New(ByVal path As String)
+            Me.path = path
+            Dim bytes() As Byte = File.ReadAllBytes(path)
+            stream.Write(bytes, 0, bytes.Length)
+            document = PresentationDocument.Open(stream, True)
         End Sub
 
         Public ReadOnly Property Slides As List(Of Slide)
@@ -61,6 +67,7 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
         Friend Sub Save(ByVal part As SlidePart)
             part.Slide.Save()
             document.Save()
+            File.WriteAllBytes(path, stream.ToArray())
         End Sub
     End Class
 

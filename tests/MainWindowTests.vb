@@ -91,7 +91,7 @@ Public Class MainWindowTests
         Dim main As E203 = Screens.SignedIn()
         Ui.Click(main.Button4)
         main.DataGridView1.ClearSelection()
-        main.DataGridView1.Rows(0).Selected = True
+        Ui.SelectRow(main.DataGridView1, 0)
         main.DataGridView1.Rows(2).Selected = True
         Dim file As String = Path.Combine(Path.GetTempPath(), "案件一覧-" & Guid.NewGuid().ToString("N") & ".csv")
         Ui.ChooseFile(file)

@@ -20,7 +20,7 @@ Public Class ProjectTests
     ' E204 opened from the project list with the first project chosen.
     Private Shared Sub OpenFirstProject(ByVal main As E203, ByVal handle As Action(Of E204))
         Ui.Click(main.Button4)
-        main.DataGridView1.Rows(0).Selected = True
+        Ui.SelectRow(main.DataGridView1, 0)
         Ui.Expect(Of E204)(handle)
         Ui.Click(main.Button2)
     End Sub
@@ -34,7 +34,7 @@ Public Class ProjectTests
                                Ui.Expect(Of E205)(Sub(c)
                                                       c.TextBox1.Text = "緑"
                                                       Ui.Click(c.Button1)
-                                                      c.DataGridView1.Rows(0).Selected = True
+                                                      Ui.SelectRow(c.DataGridView1, 0)
                                                       Ui.Click(c.Button2)
                                                   End Sub)
                                Ui.Click(d.Button2)

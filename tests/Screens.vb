@@ -14,4 +14,15 @@ Public Module Screens
         main.Show()
         Return main
     End Function
+
+    ' The proposal wizard as E204 opens it: 0 new, 1 continue, 2 redo.
+    Public Sub Wizard(ByVal openCase As Integer, ByVal proposalPk As String, ByVal handle As Action(Of E206))
+        E204.projectData.clientName = "青葉工業"
+        E204.projectData.clientType = "製造業"
+        E204.projectData.projectName = "生産管理刷新"
+        E204.projectData.projectPk = "1"
+        Ui.Expect(Of E206)(handle)
+        Dim wizard As New E206 With {.openCase = openCase, .proposalPk = proposalPk}
+        wizard.ShowDialog()
+    End Sub
 End Module

@@ -72,10 +72,19 @@ Public Module Ui
                 seen.Add(f)
                 ' Run outside the tick, so that a window the handler opens gets its own ticks.
                 Dim handle As Action(Of Form) = expected.Dequeue().Value
-                f.BeginInvoke(New Action(Sub() handle(f)))
+                f.BeginInvoke(New Action(Sub()
+                                             Try
+                                                 handle(f)
+                                             Catch ex As Exception
+                                                 problems.Add(f.GetType().Name & ": " & ex.Message)
+                                                 Console.WriteLine(problems.Last())
+                                                 f.DialogResult = DialogResult.Cancel
+                                             End Try
+                                         End Sub))
             ElseIf f.Modal OrElse IsMessageBox(f) Then
                 seen.Add(f)
                 problems.Add("unexpected window " & f.GetType().Name & " <" & If(IsMessageBox(f), MessageText(f), f.Text) & ">")
+                Console.WriteLine(problems.Last())
                 f.DialogResult = DialogResult.Cancel
             End If
         Next
@@ -90,10 +99,14 @@ Public Module Ui
         Raise(target, "OnClick")
     End Sub
 
-    ' Choose a grid row as a click on it does.
-    Public Sub ChooseRow(ByVal grid As DataGridView, ByVal index As Integer)
+    Public Sub SelectRow(ByVal grid As DataGridView, ByVal index As Integer)
         grid.ClearSelection()
         grid.Rows(index).Selected = True
+    End Sub
+
+    ' Choose a grid row as a click on it does.
+    Public Sub ChooseRow(ByVal grid As DataGridView, ByVal index As Integer)
+        SelectRow(grid, index)
         Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(0, index))
     End Sub
 
