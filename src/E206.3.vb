@@ -19,9 +19,6 @@ Partial Public Class E206
             getProducts()
             setItems()
         Else
-            ' This runs on both paths. The saved values written below are applied after it.
-            getProposalItems()
-
 
             ' These lists are filled in column order, and each index maps to a fixed slot later.
             ' Scenario i goes to the i-th scenario check box, and products 0 to 2 go to CheckBox39
@@ -139,6 +136,9 @@ Partial Public Class E206
                 AccessDB.Disconnect()
             End If
 
+            ' The type captions follow the saved 提案領域 in ComboBox2, so that the saved types below
+            ' find their radio buttons.
+            getProposalItems()
 
             ' Each lookup opens and closes its own connection. A failed connect or query in one
             ' block still lets the later blocks run with whatever the lists already hold.

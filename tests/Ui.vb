@@ -78,7 +78,7 @@ Public Module Ui
                                              Catch ex As Exception
                                                  problems.Add(f.GetType().Name & ": " & ex.Message)
                                                  Console.WriteLine(problems.Last())
-                                                 f.DialogResult = DialogResult.Cancel
+                                                 f.Dispose()
                                              End Try
                                          End Sub))
             ElseIf f.Modal OrElse IsMessageBox(f) Then

@@ -195,6 +195,24 @@ Public Class WizardTests
         Same("1|二回目", Scalar("SELECT COUNT(*) FROM proposal") & "|" & Scalar("SELECT メモ FROM proposal"), "continuing updates the same proposal")
     End Sub
 
+    Public Shared Sub ContinuingAProposalOfAnotherAreaShowsItsTypes()
+        Dim saved As String = ""
+        Screens.Wizard(0, Nothing, Sub(w)
+                                       w.ComboBox2.SelectedItem = "物流"
+                                       ChooseTypes(w)
+                                       saved = Texts(w.CheckBox29, w.CheckBox51, w.RadioButton17)
+                                       Ui.Answer(DialogResult.Yes, "終了する前に保存しますか？")
+                                       Ui.Answer(DialogResult.OK, "提案情報を保存しました。")
+                                       w.Close()
+                                   End Sub)
+        Screens.Wizard(1, "1", Sub(w)
+                                   Same("物流|■取扱品", w.ComboBox2.Text & "|" & w.GroupBox51.Text, "the saved area's type groups")
+                                   Check(w.RadioButton2.Checked AndAlso w.RadioButton17.Checked, "the saved types are chosen")
+                                   Same(saved, Texts(w.CheckBox29, w.CheckBox51, w.RadioButton17), "shown as saved")
+                                   Leave(w)
+                               End Sub)
+    End Sub
+
     Public Shared Sub ProposalHistoryNewContinueRedoAndDelete()
         Exec("INSERT INTO client (会社名, 業種, 特記事項) VALUES ('青葉工業', '製造業', '')")
         Exec("INSERT INTO project (案件名, 事業所名, 案件担当者, 受注確率, 受注予定月, 受注商品, 受注金額, 見積金額, 進捗度, 進捗課題, 顧客pk) VALUES ('生産管理刷新', '本社工場', '佐藤一郎', 1, '2026/12', '', 0, 0, 0, '', 1)")
