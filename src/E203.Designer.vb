@@ -435,17 +435,17 @@ Partial Class E203
         '
         'RadioButton8
         '
-        Me.RadioButton8.AutoSize = True
         Me.RadioButton8.Checked = True
-        Me.RadioButton8.Location = New System.Drawing.Point(3, 4)
+        Me.RadioButton8.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton8.Size = New System.Drawing.Size(64, 20)
         Me.RadioButton8.Text = "単独"
         Me.RadioButton8.Name = "RadioButton8"
         Me.RadioButton8.TabIndex = 20
         '
         'RadioButton7
         '
-        Me.RadioButton7.AutoSize = True
-        Me.RadioButton7.Location = New System.Drawing.Point(70, 4)
+        Me.RadioButton7.Location = New System.Drawing.Point(70, 3)
+        Me.RadioButton7.Size = New System.Drawing.Size(64, 20)
         Me.RadioButton7.Text = "以上"
         Me.RadioButton7.Name = "RadioButton7"
         Me.RadioButton7.TabIndex = 21
@@ -478,17 +478,17 @@ Partial Class E203
         '
         'RadioButton6
         '
-        Me.RadioButton6.AutoSize = True
         Me.RadioButton6.Checked = True
-        Me.RadioButton6.Location = New System.Drawing.Point(3, 4)
+        Me.RadioButton6.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton6.Size = New System.Drawing.Size(64, 20)
         Me.RadioButton6.Text = "単独"
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.TabIndex = 25
         '
         'RadioButton5
         '
-        Me.RadioButton5.AutoSize = True
-        Me.RadioButton5.Location = New System.Drawing.Point(70, 4)
+        Me.RadioButton5.Location = New System.Drawing.Point(70, 3)
+        Me.RadioButton5.Size = New System.Drawing.Size(64, 20)
         Me.RadioButton5.Text = "以上"
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.TabIndex = 26
