@@ -65,7 +65,6 @@ Public Module Ui
     End Function
 
     Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
-        If Environment.GetEnvironmentVariable("UIDEBUG") IsNot Nothing Then Console.Error.WriteLine("tick " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & ":" & x.Visible & ":" & x.Modal)))
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If seen.Contains(f) OrElse Not f.Visible OrElse Not Shown(f) Then Continue For
             If expected.Count > 0 AndAlso expected.Peek().Key.Invoke(f) Then
