@@ -9,7 +9,6 @@ Public Module Ui
     Private ReadOnly expected As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private ReadOnly seen As New HashSet(Of Form)
     Private ReadOnly problems As New List(Of String)
-    Public ReadOnly Messages As New List(Of String)
     Private WithEvents timer As Timer
 
     ' Handle the next window of type T that becomes visible.
@@ -18,13 +17,12 @@ Public Module Ui
         Start()
     End Sub
 
-    ' Answer the next message box; its text is kept in Messages.
+    ' Answer the next message box, checking its text where one is given.
     Public Sub Answer(ByVal result As DialogResult, Optional ByVal textContains As String = Nothing)
         expected.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
             Function(f) IsMessageBox(f),
             Sub(f)
                 Dim text As String = MessageText(f)
-                Messages.Add(text)
                 If textContains IsNot Nothing AndAlso Not text.Contains(textContains) Then problems.Add("message <" & text & "> lacks <" & textContains & ">")
                 f.DialogResult = result
             End Sub))
@@ -126,7 +124,6 @@ Public Module Ui
     Public Sub CloseAll()
         expected.Clear()
         problems.Clear()
-        Messages.Clear()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
