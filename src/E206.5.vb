@@ -111,7 +111,11 @@ Partial Public Class E206
         If (didLoad) Then 'When All Components And Controls Are Intilized
             getProposalItems()
             getScenarios()
-
+            productTable.Clear()
+            CheckBox39.Text = ""
+            CheckBox40.Text = ""
+            CheckBox41.Text = ""
+            getProducts()
             setItems()
         End If
 

@@ -213,6 +213,21 @@ Public Class WizardTests
                                End Sub)
     End Sub
 
+    Public Shared Sub AnotherAreaBringsItsOwnProducts()
+        SeedProducts()
+        Exec("INSERT INTO product (商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3) VALUES ('在庫管理', '製造', '\img\none.jpg', 'none.jpg', '', '', '')")
+        Screens.Wizard(0, Nothing, Sub(w)
+                                       w.ComboBox2.SelectedItem = "製造"
+                                       Same("在庫管理||", Texts(w.CheckBox39, w.CheckBox40, w.CheckBox41), "only the products of 製造")
+                                       Same("在庫管理||", Texts(w.TextBox124, w.TextBox125, w.TextBox126), "on the summary too")
+                                       ChooseTypes(w)
+                                       Ui.Answer(DialogResult.Yes, "終了する前に保存しますか？")
+                                       Ui.Answer(DialogResult.OK, "提案情報を保存しました。")
+                                       w.Close()
+                                   End Sub)
+        Same("4|0|0", String.Join("|", Query("SELECT 商品1pk, 商品2pk, 商品3pk FROM proposal").Rows(0).ItemArray), "the pks of 製造's products are saved")
+    End Sub
+
     Public Shared Sub ProposalHistoryNewContinueRedoAndDelete()
         Exec("INSERT INTO client (会社名, 業種, 特記事項) VALUES ('青葉工業', '製造業', '')")
         Exec("INSERT INTO project (案件名, 事業所名, 案件担当者, 受注確率, 受注予定月, 受注商品, 受注金額, 見積金額, 進捗度, 進捗課題, 顧客pk) VALUES ('生産管理刷新', '本社工場', '佐藤一郎', 1, '2026/12', '', 0, 0, 0, '', 1)")
