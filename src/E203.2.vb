@@ -310,6 +310,7 @@ Partial Public Class E203
         TextBox60.Clear()
         TextBox61.Clear()
         TextBox62.Clear()
+        clientId = ""
     End Sub
 
 
@@ -597,6 +598,7 @@ Partial Public Class E203
         AccessDB.Disconnect()
 
         searchProductData(False)
+        productId = ""
     End Sub
 
     ' 製品設定 登録

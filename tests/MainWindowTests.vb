@@ -237,6 +237,40 @@ Public Class MainWindowTests
         Check(Not File.Exists(second), "and its image file")
     End Sub
 
+    Public Shared Sub AfterADeleteAnUpdateAsksForARowAgain()
+        Exec("INSERT INTO client (会社名, 業種, 特記事項) VALUES ('青葉工業', '製造業', ''), ('緑商会', '卸売業', '')")
+        Dim kept As String = Path.Combine(Environment.CurrentDirectory, "img", Path.GetFileName(MakeImage("残る" & Guid.NewGuid().ToString("N") & ".jpg", Drawing.Color.Red)))
+        File.Copy(Path.Combine(Path.GetTempPath(), Path.GetFileName(kept)), kept)
+        Exec("INSERT INTO product (商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3) VALUES ('在庫管理', '開発', ?, ?, '', '', ''), ('生産管理', '開発', '\img\none.jpg', 'none.jpg', '', '', '')",
+             "\img\" & Path.GetFileName(kept), Path.GetFileName(kept))
+        Dim main As E203 = Screens.SignedIn()
+        main.TabControl1.SelectedIndex = 2
+        Ui.Click(main.Button10)
+        Ui.ChooseRow(main.DataGridView2, 1)
+        Ui.Answer(DialogResult.Yes, "削除します")
+        Ui.Answer(DialogResult.OK, "顧客情報を削除しました。")
+        Ui.Click(main.Button11)
+        main.TextBox60.Text = "赤松商事"
+        main.TextBox61.Text = "小売業"
+        Ui.Answer(DialogResult.OK, "変更する顧客情報を選択してください。")
+        Ui.Click(main.Button8)
+
+        main.TabControl1.SelectedIndex = 3
+        main.ComboBox1.SelectedIndex = 0
+        Ui.Raise(main.ComboBox1, "OnSelectionChangeCommitted")
+        Ui.ChooseRow(main.DataGridView3, 1)
+        Ui.Answer(DialogResult.Yes, "削除します")
+        Ui.Answer(DialogResult.OK, "商品情報を削除しました。")
+        Ui.Click(main.Button14)
+        Ui.ChooseFile(MakeImage("新しい画像.jpg", Drawing.Color.Blue))
+        Ui.Click(main.Button13)
+        main.TextBox43.Text = "新商品"
+        Ui.Answer(DialogResult.OK, "変更する商品情報を選択してください。")
+        Ui.Click(main.Button12)
+        Check(File.Exists(kept), "the image of the product left is kept")
+        Same("青葉工業|在庫管理", Scalar("SELECT 会社名 FROM client") & "|" & Scalar("SELECT 商品名 FROM product"), "no row is changed")
+    End Sub
+
     Public Shared Sub ProductChecksNeedANameAnAreaAndAnImage()
         Dim main As E203 = Screens.SignedIn()
         Ui.Answer(DialogResult.OK, "「商品名」を入力してください。")
