@@ -921,32 +921,34 @@ Partial Public Class E206
         End If
 
         For i As Integer = 0 To 4
-            If New CheckBox() {CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5}(i).Checked Then
-                scenarioTable.Remove(i)
-            End If
             Select Case i
                 Case 0
                     If CheckBox1.Checked = True Then
+                        scenarioTable.Remove(0)
                         CheckBox29.Text = ""
                         TextBox104.Text = ""
                     End If
                 Case 1
                     If CheckBox2.Checked = True Then
+                        scenarioTable.Remove(1)
                         CheckBox30.Text = ""
                         TextBox105.Text = ""
                     End If
                 Case 2
                     If CheckBox3.Checked = True Then
+                        scenarioTable.Remove(2)
                         CheckBox31.Text = ""
                         TextBox106.Text = ""
                     End If
                 Case 3
                     If CheckBox4.Checked = True Then
+                        scenarioTable.Remove(3)
                         CheckBox32.Text = ""
                         TextBox107.Text = ""
                     End If
                 Case 4
                     If CheckBox5.Checked = True Then
+                        scenarioTable.Remove(4)
                         CheckBox33.Text = ""
                         TextBox108.Text = ""
                     End If
