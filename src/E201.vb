@@ -24,20 +24,7 @@ Public Class E201
 
         Dim row As DataRow = dt.Rows(0)
         E203.employeeId = row("pk")
-        E203.employee.pk = row("pk")
-        E203.employee.id = row("ID")
-        E203.employee.name = row("氏名")
-        E203.employee.campanyName = row("会社名")
-        E203.employee.branchName = row("支店名")
-        E203.employee.password = row("パスワード")
-        E203.employee.zipCode = row("郵便番号")
-        E203.employee.address = row("住所")
-        E203.employee.tel = row("TEL")
-        E203.employee.fax = row("FAX")
-        E203.employee.cellPhone = row("携帯番号")
-        E203.employee.email = row("Email")
-        E203.employee.question = row("秘密の質問（質問）")
-        E203.employee.answer = row("秘密の質問（回答）")
+        E203.employee.Load(row)
 
         Me.DialogResult = DialogResult.Ignore
         Me.Close()

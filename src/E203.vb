@@ -151,20 +151,7 @@ Partial Public Class E203
                     ' CheckFormOfEmployee treats index 0 as "not chosen".
                     Me.ComboBox5.SelectedIndex = dt.Rows(0)("秘密の質問（質問）")
                     Me.TextBox27.Text = dt.Rows(0)("秘密の質問（回答）")
-                    employee.pk = dt.Rows(0)("pk")
-                    employee.id = dt.Rows(0)("ID")
-                    employee.name = dt.Rows(0)("氏名")
-                    employee.campanyName = dt.Rows(0)("会社名")
-                    employee.branchName = dt.Rows(0)("支店名")
-                    employee.password = dt.Rows(0)("パスワード")
-                    employee.zipCode = dt.Rows(0)("郵便番号")
-                    employee.address = dt.Rows(0)("住所")
-                    employee.tel = dt.Rows(0)("TEL")
-                    employee.fax = dt.Rows(0)("FAX")
-                    employee.cellPhone = dt.Rows(0)("携帯番号")
-                    employee.email = dt.Rows(0)("Email")
-                    employee.question = dt.Rows(0)("秘密の質問（質問）")
-                    employee.answer = dt.Rows(0)("秘密の質問（回答）")
+                    employee.Load(dt.Rows(0))
 
                 End If
                 AccessDB.Disconnect()

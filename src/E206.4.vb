@@ -390,15 +390,7 @@ Partial Public Class E206
                         ' keep their old captions.
                         For i = 0 To 2
                             If resultTable.Rows.Count > i Then
-                                Dim product As ProductData = New ProductData()
-                                product.pk = resultTable.Rows(i)("pk")
-                                product.name = resultTable.Rows(i)("商品名")
-                                product.range = resultTable.Rows(i)("提案領域")
-                                product.image = resultTable.Rows(i)("画像")
-                                product.imageName = resultTable.Rows(i)("画像名称")
-                                product.catch1 = resultTable.Rows(i)("キャッチフレーズ1")
-                                product.catch2 = resultTable.Rows(i)("キャッチフレーズ2")
-                                product.catch3 = resultTable.Rows(i)("キャッチフレーズ3")
+                                Dim product As ProductData = readProduct(resultTable.Rows(i))
                                 'productTableに各レコードを入れる
                                 productTable.Add(i, product)
                                 ' 画面に商品名称を表示する
@@ -759,6 +751,20 @@ Partial Public Class E206
         End If
     End Sub
 
+    '商品テーブルの1行を ProductData にする（getProducts と商品の次候補）
+    Private Function readProduct(ByVal row As DataRow) As ProductData
+        Dim product As ProductData = New ProductData()
+        product.pk = row("pk")
+        product.name = row("商品名")
+        product.range = row("提案領域")
+        product.image = row("画像")
+        product.imageName = row("画像名称")
+        product.catch1 = row("キャッチフレーズ1")
+        product.catch2 = row("キャッチフレーズ2")
+        product.catch3 = row("キャッチフレーズ3")
+        Return product
+    End Function
+
     '商品の次候補：選ばれた商品を getProducts と同じ項目で読み込んで入れ替える
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         Dim boxes() As CheckBox = {Me.CheckBox39, Me.CheckBox40, Me.CheckBox41}
@@ -792,15 +798,7 @@ Partial Public Class E206
             Exit Sub
         End If
 
-        Dim product As ProductData = New ProductData()
-        product.pk = resultTable.Rows(0)("pk")
-        product.name = resultTable.Rows(0)("商品名")
-        product.range = resultTable.Rows(0)("提案領域")
-        product.image = resultTable.Rows(0)("画像")
-        product.imageName = resultTable.Rows(0)("画像名称")
-        product.catch1 = resultTable.Rows(0)("キャッチフレーズ1")
-        product.catch2 = resultTable.Rows(0)("キャッチフレーズ2")
-        product.catch3 = resultTable.Rows(0)("キャッチフレーズ3")
+        Dim product As ProductData = readProduct(resultTable.Rows(0))
         productTable(k) = product
         boxes(k).Text = product.name
         texts(k).Text = product.name

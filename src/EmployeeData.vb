@@ -142,4 +142,23 @@ Public Class EmployeeData
             _answer = value
         End Set
     End Property
+    ''' <summary>
+    ''' Fills every field from a row of the employee table.
+    ''' </summary>
+    Public Sub Load(ByVal row As DataRow)
+        pk = row("pk")
+        id = row("ID")
+        name = row("氏名")
+        campanyName = row("会社名")
+        branchName = row("支店名")
+        password = row("パスワード")
+        zipCode = row("郵便番号")
+        address = row("住所")
+        tel = row("TEL")
+        fax = row("FAX")
+        cellPhone = row("携帯番号")
+        email = row("Email")
+        question = row("秘密の質問（質問）")
+        answer = row("秘密の質問（回答）")
+    End Sub
 End Class
