@@ -423,10 +423,13 @@ Partial Public Class E203
         imgRelativePath = imgName
         imgTextName = TextBox42.Text
 
+        ' 元の登録画像（画像を差し替える場合のみ。行の更新が成功してから削除する）
+        Dim oldImgName As String = Nothing
+
         ' 選択された画像パスとDBを比較して違っていれば更新処理する
         If imgName <> DataGridView3.SelectedRows(0).Cells(2).Value Then
-            ' The old image is deleted only after the copy succeeds. If the copy fails, the stored
-            ' path still points at an existing file.
+            ' The old image is deleted only after the row is updated. If the copy or the update
+            ' fails, the stored path still points at an existing file.
             Try
                 ' 難読性を上げるため最後に拡張子をつける
                 If Not imgName.EndsWith(".jpg", StringComparison.OrdinalIgnoreCase) Then
@@ -458,11 +461,10 @@ Partial Public Class E203
                     File.Copy(TextBox38.Text, imgName)
                 End If
 
-                ' 元の登録画像は削除
-                File.Delete(System.Environment.CurrentDirectory & DataGridView3.SelectedRows(0).Cells(2).Value)
+                oldImgName = System.Environment.CurrentDirectory & DataGridView3.SelectedRows(0).Cells(2).Value
             Catch ex As Exception
-                ' Any copy or delete failure returns before the database is opened, so the row is
-                ' not updated.
+                ' Any copy failure returns before the database is opened, so the row is not
+                ' updated.
                 MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End Try
@@ -470,6 +472,8 @@ Partial Public Class E203
 
         If Not AccessDB.Connect Then
             MsgBox("DBの接続が失敗しました")
+            ' コピーした画像は削除
+            If oldImgName IsNot Nothing Then File.Delete(imgName)
             Return
         End If
 
@@ -491,8 +495,12 @@ Partial Public Class E203
         Try
             If AccessDB.ExecuteSql(sql, args) Then
                 MessageBox.Show("商品情報を変更しました。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                ' 元の登録画像は削除
+                If oldImgName IsNot Nothing Then File.Delete(oldImgName)
             Else
                 MessageBox.Show("データ更新に失敗しました。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ' コピーした画像は削除
+                If oldImgName IsNot Nothing Then File.Delete(imgName)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -560,20 +568,13 @@ Partial Public Class E203
         ' 削除処理実行
         Dim sql As String = "DELETE FROM product WHERE pk IN ("
         Dim args As New ArrayList
+        ' 商品のプレビュー画像ファイル（行の削除が成功してから削除する）
+        Dim images As New List(Of FileInfo)
         For Each dgr As DataGridViewRow In DataGridView3.SelectedRows
             sql += "?,"
             ' The product pk is in Cells(7), and the stored relative image path is in Cells(2).
             args.Add(dgr.Cells(7).Value)
-            ' 商品のプレビュー画像ファイルを削除
-            Dim fi As New FileInfo(Environment.CurrentDirectory & dgr.Cells(2).Value)
-            Try
-                ' FileInfo.Delete does not throw for a missing file, so an absent image does not
-                ' block deleting the row. Any other failure returns before the DELETE runs.
-                fi.Delete()
-            Catch ex As Exception
-                MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return
-            End Try
+            images.Add(New FileInfo(Environment.CurrentDirectory & dgr.Cells(2).Value))
         Next
 
         ' Drops the trailing comma. The selection check above ensures at least one ?.
@@ -587,6 +588,10 @@ Partial Public Class E203
         Try
             If AccessDB.ExecuteSql(sql, args) Then
                 MessageBox.Show("商品情報を削除しました。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                ' 商品のプレビュー画像ファイルを削除（FileInfo.Delete does not throw for a missing file）
+                For Each fi As FileInfo In images
+                    fi.Delete()
+                Next
             Else
                 MessageBox.Show("データ更新に失敗しました。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
@@ -662,6 +667,8 @@ Partial Public Class E203
 
         If Not AccessDB.Connect Then
             MsgBox("DBの接続が失敗しました")
+            ' コピーした画像は削除
+            File.Delete(imgName)
             Return
         End If
 
@@ -686,6 +693,8 @@ Partial Public Class E203
                 MessageBox.Show("商品情報を新規保存しました。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("データ更新に失敗しました。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ' コピーした画像は削除
+                File.Delete(imgName)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -30,6 +30,8 @@ Partial Class E203
                 ' Maps each project pk, as a string, to that project's progress fields already
                 ' joined. Each field ends with a comma, so the block fits between 担当者名 and 提案日.
                 Dim hashtable2 As New Hashtable
+                ' 商談がない回は空欄4項目で埋める（15回に満たない案件、商談のない案件）
+                Dim emptySteps = Function(n As Integer) String.Concat(Enumerable.Repeat(""""","""","""","""",", Math.Max(n, 0)))
 
                 '1:N問題
                 If Not AccessDB.Connect Then
@@ -58,18 +60,25 @@ Partial Class E203
                             If dt2.Rows.Count <> 0 Then
                                 Dim pk As String = ""
                                 Dim result2 As String = ""
+                                Dim steps As Integer = 0
+                                quoteValues(dt2)
                                 For i = 0 To dt2.Rows.Count - 1
 
                                     ' Group break: when the pk changes, the finished block for the
-                                    ' previous project is stored and a new one starts.
+                                    ' previous project is stored, filled up to 15 steps, and a new
+                                    ' one starts.
                                     If i <> 0 Then
                                         If pk <> dt2.Rows(i).Item("案件pk").ToString Then
-                                            hashtable2.Add(pk, result2)
+                                            hashtable2.Add(pk, result2 & emptySteps(15 - steps))
                                             result2 = ""
+                                            steps = 0
                                         End If
                                     End If
 
                                     pk = dt2.Rows(i).Item("案件pk").ToString
+                                    ' ヘッダーは15回分なので16回目以降は出力しない
+                                    steps += 1
+                                    If steps > 15 Then Continue For
                                     ' Each step adds date, proposal flag and content, and the
                                     ' Select below adds the progress label, giving four fields per
                                     ' step.
@@ -96,7 +105,7 @@ Partial Class E203
                                 Next
                                 ' Stores the last project's block, which the group break inside
                                 ' the loop never reaches.
-                                hashtable2.Add(pk, result2)
+                                hashtable2.Add(pk, result2 & emptySteps(15 - steps))
                             End If
 
                         End If
@@ -135,10 +144,11 @@ Partial Class E203
                         dt = AccessDB.GetDataset(select_sql, params)
                         If Not dt Is Nothing Then
                             If dt.Rows.Count <> 0 Then
+                                quoteValues(dt)
                                 For i = 0 To dt.Rows.Count - 1
                                     ' The progress block for this pk is spliced in after 担当者名. Its
                                     ' own trailing comma separates it from 提案日.
-                                    sw.WriteLine("""" & dt.Rows(i).Item("会社名") & """,""" & dt.Rows(i).Item("業種") & """,""" & dt.Rows(i).Item("案件名") & """,""" & dt.Rows(i).Item("事業所名") & """,""" & dt.Rows(i).Item("特記事項") & """,""" & dt.Rows(i).Item("受注確率") & """,""" & dt.Rows(i).Item("受注商品") & """,""" & dt.Rows(i).Item("受注金額") & """,""" & dt.Rows(i).Item("見積金額") & """,""" & dt.Rows(i).Item("受注予定月") & """,""" & dt.Rows(i).Item("進捗課題") & """,""" & dt.Rows(i).Item("担当者名") & """," & hashtable2.Item(dt.Rows(i).Item("pk").ToString) & """" & dt.Rows(i).Item("提案日") & """,""" & dt.Rows(i).Item("提案領域") & """,""" & dt.Rows(i).Item("メモ") & """,""" & dt.Rows(i).Item("顧客タイプ1") & """,""" & dt.Rows(i).Item("顧客タイプ2") & """,""" & dt.Rows(i).Item("顧客タイプ3") & """,""" & dt.Rows(i).Item("顧客タイプ4") & """,""" & dt.Rows(i).Item("顧客タイプ5") & """,""" & dt.Rows(i).Item("顧客タイプ6") & """,""" & dt.Rows(i).Item("はじめに") & """,""" & dt.Rows(i).Item("シナリオ1") & """,""" & dt.Rows(i).Item("シナリオ2") & """,""" & dt.Rows(i).Item("シナリオ3") & """,""" & dt.Rows(i).Item("シナリオ4") & """,""" & dt.Rows(i).Item("シナリオ5") & """,""" & dt.Rows(i).Item("シナリオ6") & """,""" & dt.Rows(i).Item("シナリオ7") & """,""" & dt.Rows(i).Item("シナリオ8") & """,""" & dt.Rows(i).Item("シナリオ9") & """,""" & dt.Rows(i).Item("シナリオ10") & """,""" & dt.Rows(i).Item("シナリオ11") & """,""" & dt.Rows(i).Item("シナリオ12") & """,""" & dt.Rows(i).Item("シナリオ13") & """,""" & dt.Rows(i).Item("シナリオ14") & """,""" & dt.Rows(i).Item("シナリオ15") & """,""" & dt.Rows(i).Item("シナリオ16") & """,""" & dt.Rows(i).Item("シナリオ17") & """,""" & dt.Rows(i).Item("シナリオ18") & """,""" & dt.Rows(i).Item("シナリオ19") & """,""" & dt.Rows(i).Item("シナリオ20") & """")
+                                    sw.WriteLine("""" & dt.Rows(i).Item("会社名") & """,""" & dt.Rows(i).Item("業種") & """,""" & dt.Rows(i).Item("案件名") & """,""" & dt.Rows(i).Item("事業所名") & """,""" & dt.Rows(i).Item("特記事項") & """,""" & dt.Rows(i).Item("受注確率") & """,""" & dt.Rows(i).Item("受注商品") & """,""" & dt.Rows(i).Item("受注金額") & """,""" & dt.Rows(i).Item("見積金額") & """,""" & dt.Rows(i).Item("受注予定月") & """,""" & dt.Rows(i).Item("進捗課題") & """,""" & dt.Rows(i).Item("担当者名") & """," & If(hashtable2.Item(dt.Rows(i).Item("pk").ToString), emptySteps(15)) & """" & dt.Rows(i).Item("提案日") & """,""" & dt.Rows(i).Item("提案領域") & """,""" & dt.Rows(i).Item("メモ") & """,""" & dt.Rows(i).Item("顧客タイプ1") & """,""" & dt.Rows(i).Item("顧客タイプ2") & """,""" & dt.Rows(i).Item("顧客タイプ3") & """,""" & dt.Rows(i).Item("顧客タイプ4") & """,""" & dt.Rows(i).Item("顧客タイプ5") & """,""" & dt.Rows(i).Item("顧客タイプ6") & """,""" & dt.Rows(i).Item("はじめに") & """,""" & dt.Rows(i).Item("シナリオ1") & """,""" & dt.Rows(i).Item("シナリオ2") & """,""" & dt.Rows(i).Item("シナリオ3") & """,""" & dt.Rows(i).Item("シナリオ4") & """,""" & dt.Rows(i).Item("シナリオ5") & """,""" & dt.Rows(i).Item("シナリオ6") & """,""" & dt.Rows(i).Item("シナリオ7") & """,""" & dt.Rows(i).Item("シナリオ8") & """,""" & dt.Rows(i).Item("シナリオ9") & """,""" & dt.Rows(i).Item("シナリオ10") & """,""" & dt.Rows(i).Item("シナリオ11") & """,""" & dt.Rows(i).Item("シナリオ12") & """,""" & dt.Rows(i).Item("シナリオ13") & """,""" & dt.Rows(i).Item("シナリオ14") & """,""" & dt.Rows(i).Item("シナリオ15") & """,""" & dt.Rows(i).Item("シナリオ16") & """,""" & dt.Rows(i).Item("シナリオ17") & """,""" & dt.Rows(i).Item("シナリオ18") & """,""" & dt.Rows(i).Item("シナリオ19") & """,""" & dt.Rows(i).Item("シナリオ20") & """")
                                 Next
                             End If
                         End If
@@ -160,6 +170,17 @@ Partial Class E203
             MessageBox.Show("案件を選択してください。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
 
+    End Sub
+
+    ' CSVの値の中の「"」は「""」にする
+    Private Sub quoteValues(ByVal dt As DataTable)
+        For Each row As DataRow In dt.Rows
+            For Each column As DataColumn In dt.Columns
+                If TypeOf row(column) Is String Then
+                    row(column) = row(column).Replace("""", """""")
+                End If
+            Next
+        Next
     End Sub
 
 

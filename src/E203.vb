@@ -154,11 +154,11 @@ Partial Public Class E203
                     employee.Load(dt.Rows(0))
 
                 End If
-                AccessDB.Disconnect()
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
+            AccessDB.Disconnect()
         End If
 
 
@@ -380,7 +380,7 @@ Partial Public Class E203
 
             ' 案件一覧表示   
             ' 進捗度で降順に並べる
-            sqlSelect = sqlSelect + "ORDER BY project.pk ASC, 進捗度 DESC"
+            sqlSelect = sqlSelect + "ORDER BY 進捗度 DESC, project.pk ASC"
 
 
 
@@ -394,8 +394,8 @@ Partial Public Class E203
                         Me.DataGridView1.Rows.Clear()
 
                         Dim i As Integer
-                        Dim totalQuoteAmount As Integer
-                        Dim totalSalesAmount As Integer
+                        Dim totalQuoteAmount As Long
+                        Dim totalSalesAmount As Long
                         For i = 0 To dt.Rows.Count - 1 Step 1
                             DataGridView1.Rows.Add()
                             DataGridView1.Rows(i).Cells(0).Value = dt.Rows(i)("社員名")
@@ -456,6 +456,8 @@ Partial Public Class E203
                             MessageBox.Show("該当データはありませんでした。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End If
                         Me.DataGridView1.Rows.Clear()
+                        TextBox6.Clear()
+                        TextBox7.Clear()
                     End If
                 End If
 

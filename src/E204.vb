@@ -50,8 +50,10 @@ Public Class E204
                 Return
             End If
 
-            '保存処理
-            saveProject()
+            '保存処理（失敗した場合は閉じない）
+            If Not saveProject() Then
+                e.Cancel = True
+            End If
         ElseIf (dlgResult = DialogResult.Cancel) Then
             e.Cancel = True
         End If
@@ -262,6 +264,7 @@ Public Class E204
         '事前チェック
         If Not AccessDB.Connect() Then
             MsgBox("DBの接続が失敗しました")
+            result = False
         Else
             Dim sql As String
             sql = ""
@@ -346,14 +349,15 @@ Public Class E204
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                result = False
             End Try
             '切断する
             AccessDB.Disconnect()
         End If
 
 
-        ' 新規の時のみ案件pkを取得してprojectDataにセットする
-        If (isNew) Then
+        ' 新規の時のみ案件pkを取得してprojectDataにセットする（登録に失敗した場合は取得しない）
+        If (isNew AndAlso result) Then
 
             ' 案件情報Pkをprojectデータに追加する処理
             'DB処理
@@ -396,85 +400,90 @@ Public Class E204
             '新規登録
             '===============================
             '（新規の場合）
-            For i As Integer = 0 To CInt(DataGridView1.Rows.Count - 1)
+            ' 案件の登録に失敗した場合は商談を登録しない（他の案件に付けないため）
+            If (result) Then
+                For i As Integer = 0 To CInt(DataGridView1.Rows.Count - 1)
 
-                '事前チェック
-                If Not AccessDB.Connect() Then
-                    MsgBox("DBの接続が失敗しました")
-                Else
-                    Dim sql As String
-                    ' Each business row is linked through MAX(pk) FROM project, which is the same
-                    ' project the query above reads back. Only the first five values come from
-                    ' args.
-                    sql = "INSERT INTO business (回数, 日付, 内容, 進捗度, 提案, 案件pk, 作成日, 更新日) SELECT ?, ?, ?, ?, ?, MAX(pk), now(), now() FROM project"
-                    Dim args As New ArrayList
-                    args.Add(DataGridView1.Rows(i).Cells("回数").Value)
-                    args.Add(DataGridView1.Rows(i).Cells("日付").Value)
-                    args.Add(DataGridView1.Rows(i).Cells("内容").Value)
-                    ' Despite its name, probability holds the 進捗度 code here: 1 to 6 for the combo
-                    ' items and 0 when the cell is blank.
-                    Dim probability As Integer = 0
-                    Dim progress As Object
-                    progress = DataGridView1.Rows(i).Cells("進捗度").Value
-                    If (progress = "情報収集") Then
-                        probability = 1
-                    ElseIf (progress = "課題確認") Then
-                        probability = 2
-                    ElseIf (progress = "概要提案") Then
-                        probability = 3
-                    ElseIf (progress = "見積提案") Then
-                        probability = 4
-                    ElseIf (progress = "条件折衝") Then
-                        probability = 5
-                    ElseIf (progress = "受注確定") Then
-                        probability = 6
-                    End If
-                    args.Add(probability)
+                    '事前チェック
+                    If Not AccessDB.Connect() Then
+                        MsgBox("DBの接続が失敗しました")
+                        result = False
+                    Else
+                        Dim sql As String
+                        ' Each business row is linked through MAX(pk) FROM project, which is the same
+                        ' project the query above reads back. Only the first five values come from
+                        ' args.
+                        sql = "INSERT INTO business (回数, 日付, 内容, 進捗度, 提案, 案件pk, 作成日, 更新日) SELECT ?, ?, ?, ?, ?, MAX(pk), now(), now() FROM project"
+                        Dim args As New ArrayList
+                        args.Add(DataGridView1.Rows(i).Cells("回数").Value)
+                        args.Add(DataGridView1.Rows(i).Cells("日付").Value)
+                        args.Add(DataGridView1.Rows(i).Cells("内容").Value)
+                        ' Despite its name, probability holds the 進捗度 code here: 1 to 6 for the combo
+                        ' items and 0 when the cell is blank.
+                        Dim probability As Integer = 0
+                        Dim progress As Object
+                        progress = DataGridView1.Rows(i).Cells("進捗度").Value
+                        If (progress = "情報収集") Then
+                            probability = 1
+                        ElseIf (progress = "課題確認") Then
+                            probability = 2
+                        ElseIf (progress = "概要提案") Then
+                            probability = 3
+                        ElseIf (progress = "見積提案") Then
+                            probability = 4
+                        ElseIf (progress = "条件折衝") Then
+                            probability = 5
+                        ElseIf (progress = "受注確定") Then
+                            probability = 6
+                        End If
+                        args.Add(probability)
 
-                    args.Add(DataGridView1.Rows(i).Cells("提案").Value)
+                        args.Add(DataGridView1.Rows(i).Cells("提案").Value)
 
-                    Try
-                        '実行する
-                        If Not AccessDB.ExecuteSql(sql, args) Then
-                            '失敗したときの処理
+                        Try
+                            '実行する
+                            If Not AccessDB.ExecuteSql(sql, args) Then
+                                '失敗したときの処理
+                                result = False
+                            End If
+                        Catch ex As Exception
+                            MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             result = False
-                        End If
-                    Catch ex As Exception
-                        MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    End Try
-                    '切断する
-                    AccessDB.Disconnect()
+                        End Try
+                        '切断する
+                        AccessDB.Disconnect()
 
-                    ' businessPkをdataGridに追加する処理
-                    If result Then
-                        'DB処理
-                        '事前チェック
-                        If Not AccessDB.Connect() Then
-                            MsgBox("DBの接続が失敗しました")
-                        Else
-                            Dim sqlMaxPk As String
-                            Dim ret As DataTable
-                            sqlMaxPk = "SELECT MAX(pk) AS pk FROM business "
-                            Try
-                                ret = New DataTable
-                                ret = AccessDB.GetDataset(sqlMaxPk)
+                        ' businessPkをdataGridに追加する処理
+                        If result Then
+                            'DB処理
+                            '事前チェック
+                            If Not AccessDB.Connect() Then
+                                MsgBox("DBの接続が失敗しました")
+                            Else
+                                Dim sqlMaxPk As String
+                                Dim ret As DataTable
+                                sqlMaxPk = "SELECT MAX(pk) AS pk FROM business "
+                                Try
+                                    ret = New DataTable
+                                    ret = AccessDB.GetDataset(sqlMaxPk)
 
-                                '取得できなかった場合の処理
-                                If ret Is Nothing OrElse ret.Rows.Count = 0 Then
-                                Else
-                                    'データが取得できた場合の処理
-                                    DataGridView1.Rows(i).Cells("businessPk").Value = ret.Rows(0)("pk")
-                                End If
+                                    '取得できなかった場合の処理
+                                    If ret Is Nothing OrElse ret.Rows.Count = 0 Then
+                                    Else
+                                        'データが取得できた場合の処理
+                                        DataGridView1.Rows(i).Cells("businessPk").Value = ret.Rows(0)("pk")
+                                    End If
 
-                            Catch ex As Exception
-                                MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                            End Try
-                            '切断する
-                            AccessDB.Disconnect()
+                                Catch ex As Exception
+                                    MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                End Try
+                                '切断する
+                                AccessDB.Disconnect()
+                            End If
                         End If
                     End If
-                End If
-            Next i
+                Next i
+            End If
 
             '========
             'メッセージ（新規の時）
@@ -494,6 +503,7 @@ Public Class E204
                 '事前チェック
                 If Not AccessDB.Connect() Then
                     MsgBox("DBの接続が失敗しました")
+                    result = False
                 Else
                     Dim sql As String
                     ' 案件pk is rewritten on every row with the current project key.
@@ -531,6 +541,7 @@ Public Class E204
                         End If
                     Catch ex As Exception
                         MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        result = False
                     End Try
                     '切断する
                     AccessDB.Disconnect()
@@ -548,6 +559,7 @@ Public Class E204
                 '事前チェック
                 If Not AccessDB.Connect() Then
                     MsgBox("DBの接続が失敗しました")
+                    result = False
                 Else
                     Dim sql As String
                     sql = "UPDATE proposal SET 確定 = ?, メモ = ?, 更新日 = now() WHERE pk = ? "
@@ -563,6 +575,7 @@ Public Class E204
                         End If
                     Catch ex As Exception
                         MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        result = False
                     End Try
                     '切断する
                     AccessDB.Disconnect()
@@ -782,7 +795,8 @@ Public Class E204
     Private Sub TextBox26_KeyUp(sender As Object, e As KeyEventArgs) Handles TextBox26.KeyUp
         ' Once the fourth character (the year) is typed, "/" is appended. With MaxLength 7 this
         ' leaves two characters for the month, in the form yyyy/MM.
-        If (TextBox26.Text.Trim.Length = 4) Then
+        ' BackSpaceでスラッシュを消した場合は挿入しない
+        If (e.KeyCode <> Keys.Back AndAlso TextBox26.Text.Trim.Length = 4) Then
             TextBox26.Text = TextBox26.Text + "/"
             ' Setting Text moves the caret to the start, so it is put back at the end to let
             ' typing continue after the slash.
@@ -849,138 +863,144 @@ Public Class E204
                 'エクセル起動
                 Dim excelApp As Excel.Application
                 excelApp = New Excel.Application()
+                Try
 
-                'オープン
-                Dim Book As Excel.Workbook
-                Book = excelApp.Workbooks.Open(SaveFileDialog1.FileName)
+                    'オープン
+                    Dim Book As Excel.Workbook
+                    Book = excelApp.Workbooks.Open(SaveFileDialog1.FileName)
 
-                '書き込み
-                'Sheet1にデータを書き込みます。
-                Book.Worksheets("Sheet1").Range("AJ1").Value = "'日付：" & System.DateTime.Now.ToString("yyyy/MM/dd")
+                    '書き込み
+                    'Sheet1にデータを書き込みます。
+                    Book.Worksheets("Sheet1").Range("AJ1").Value = "'日付：" & System.DateTime.Now.ToString("yyyy/MM/dd")
 
-                Book.Worksheets("Sheet1").Range("AJ5").Value = "'" & TextBox23.Text
-                Book.Worksheets("Sheet1").Range("I9").Value = "'" & TextBox21.Text
-                Book.Worksheets("Sheet1").Range("I10").Value = "'" & TextBox22.Text
-                Book.Worksheets("Sheet1").Range("I11").Value = "'" & TextBox24.Text
-                Book.Worksheets("Sheet1").Range("I12").Value = "'" & TextBox25.Text
-                Book.Worksheets("Sheet1").Range("AJ9").Value = "'" & ComboBox1.SelectedItem.ToString
-                Book.Worksheets("Sheet1").Range("AJ10").Value = "'" & TextBox26.Text
-                Book.Worksheets("Sheet1").Range("AJ11").Value = "'" & TextBox28.Text
-                Book.Worksheets("Sheet1").Range("AJ12").Value = "'" & TextBox29.Text
-                Book.Worksheets("Sheet1").Range("AJ13").Value = "'" & TextBox27.Text
-                '進捗、提案箇所書き込み
-                For i As Integer = 0 To 14
-                    If (DataGridView1.Rows(14 - i).Cells(1).Value.ToString.Trim = "") Then
-                    Else
-                        Book.Worksheets("Sheet1").Range("I16").Value = "'" & DataGridView1.Rows(14 - i).Cells(1).Value
-                        Book.Worksheets("Sheet1").Range("I17").Value = "'" & DataGridView1.Rows(14 - i).Cells(4).Value
-                        Book.Worksheets("Sheet1").Range("I18").Value = "'" & DataGridView1.Rows(14 - i).Cells(3).Value
-                        Exit For
-                    End If
-                Next i
-
-                'DB処理
-                '事前チェック
-                If Not AccessDB.Connect() Then
-                    MsgBox("DBの接続が失敗しました")
-                Else
-                    Dim sql As String
-                    ' Only the first row returned is written to the sheet. Sheet row 29 is left
-                    ' untouched in both the D and AA columns.
-                    sql = "SELECT シナリオ1, シナリオ2, シナリオ3, シナリオ4, シナリオ5, シナリオ6, シナリオ7, シナリオ8, シナリオ9, シナリオ10, シナリオ11, シナリオ12, シナリオ13, シナリオ14, シナリオ15, シナリオ16, シナリオ17, シナリオ18, シナリオ19, シナリオ20 FROM proposal WHERE 提案日 = (SELECT MAX(提案日) FROM proposal WHERE 案件pk = ?) ORDER BY pk"
-                    Dim args As New ArrayList
-                    args.Add(projectData.projectPk)
-                    Dim ret As DataTable
-                    Try
-                        ret = New DataTable
-                        ret = AccessDB.GetDataset(sql, args)
-
-                        '取得できなかった場合の処理
-                        If ret Is Nothing OrElse ret.Rows.Count = 0 Then
+                    Book.Worksheets("Sheet1").Range("AJ5").Value = "'" & TextBox23.Text
+                    Book.Worksheets("Sheet1").Range("I9").Value = "'" & TextBox21.Text
+                    Book.Worksheets("Sheet1").Range("I10").Value = "'" & TextBox22.Text
+                    Book.Worksheets("Sheet1").Range("I11").Value = "'" & TextBox24.Text
+                    Book.Worksheets("Sheet1").Range("I12").Value = "'" & TextBox25.Text
+                    Book.Worksheets("Sheet1").Range("AJ9").Value = "'" & ComboBox1.SelectedItem
+                    Book.Worksheets("Sheet1").Range("AJ10").Value = "'" & TextBox26.Text
+                    Book.Worksheets("Sheet1").Range("AJ11").Value = "'" & TextBox28.Text
+                    Book.Worksheets("Sheet1").Range("AJ12").Value = "'" & TextBox29.Text
+                    Book.Worksheets("Sheet1").Range("AJ13").Value = "'" & TextBox27.Text
+                    '進捗、提案箇所書き込み
+                    For i As Integer = 0 To 14
+                        If (DataGridView1.Rows(14 - i).Cells(1).Value.ToString.Trim = "") Then
                         Else
-                            'データが取得できた場合の処理
-                            Book.Worksheets("Sheet1").Range("D24").Value = "'" & ret.Rows(0)("シナリオ1")
-                            Book.Worksheets("Sheet1").Range("D25").Value = "'" & ret.Rows(0)("シナリオ2")
-                            Book.Worksheets("Sheet1").Range("D26").Value = "'" & ret.Rows(0)("シナリオ3")
-                            Book.Worksheets("Sheet1").Range("D27").Value = "'" & ret.Rows(0)("シナリオ4")
-                            Book.Worksheets("Sheet1").Range("D28").Value = "'" & ret.Rows(0)("シナリオ5")
-                            Book.Worksheets("Sheet1").Range("D30").Value = "'" & ret.Rows(0)("シナリオ6")
-                            Book.Worksheets("Sheet1").Range("D31").Value = "'" & ret.Rows(0)("シナリオ7")
-                            Book.Worksheets("Sheet1").Range("D32").Value = "'" & ret.Rows(0)("シナリオ8")
-                            Book.Worksheets("Sheet1").Range("D33").Value = "'" & ret.Rows(0)("シナリオ9")
-                            Book.Worksheets("Sheet1").Range("D34").Value = "'" & ret.Rows(0)("シナリオ10")
-                            Book.Worksheets("Sheet1").Range("AA24").Value = "'" & ret.Rows(0)("シナリオ11")
-                            Book.Worksheets("Sheet1").Range("AA25").Value = "'" & ret.Rows(0)("シナリオ12")
-                            Book.Worksheets("Sheet1").Range("AA26").Value = "'" & ret.Rows(0)("シナリオ13")
-                            Book.Worksheets("Sheet1").Range("AA27").Value = "'" & ret.Rows(0)("シナリオ14")
-                            Book.Worksheets("Sheet1").Range("AA28").Value = "'" & ret.Rows(0)("シナリオ15")
-                            Book.Worksheets("Sheet1").Range("AA30").Value = "'" & ret.Rows(0)("シナリオ16")
-                            Book.Worksheets("Sheet1").Range("AA31").Value = "'" & ret.Rows(0)("シナリオ17")
-                            Book.Worksheets("Sheet1").Range("AA32").Value = "'" & ret.Rows(0)("シナリオ18")
-                            Book.Worksheets("Sheet1").Range("AA33").Value = "'" & ret.Rows(0)("シナリオ19")
-                            Book.Worksheets("Sheet1").Range("AA34").Value = "'" & ret.Rows(0)("シナリオ20")
+                            Book.Worksheets("Sheet1").Range("I16").Value = "'" & DataGridView1.Rows(14 - i).Cells(1).Value
+                            Book.Worksheets("Sheet1").Range("I17").Value = "'" & DataGridView1.Rows(14 - i).Cells(4).Value
+                            Book.Worksheets("Sheet1").Range("I18").Value = "'" & DataGridView1.Rows(14 - i).Cells(3).Value
+                            Exit For
                         End If
-                    Catch ex As Exception
-                        MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    End Try
-                    '切断する
-                    AccessDB.Disconnect()
-                End If
+                    Next i
 
-                ' Grid row i goes to sheet row 39 + i, with the date in F, 進捗度 in K and 内容 in N.
-                ' For example, grid row 3 goes to F42, K42 and N42.
-                Book.Worksheets("Sheet1").Range("F39").Value = "'" & DataGridView1.Rows(0).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K39").Value = "'" & DataGridView1.Rows(0).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N39").Value = "'" & DataGridView1.Rows(0).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F40").Value = "'" & DataGridView1.Rows(1).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K40").Value = "'" & DataGridView1.Rows(1).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N40").Value = "'" & DataGridView1.Rows(1).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F41").Value = "'" & DataGridView1.Rows(2).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K41").Value = "'" & DataGridView1.Rows(2).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N41").Value = "'" & DataGridView1.Rows(2).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F42").Value = "'" & DataGridView1.Rows(3).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K42").Value = "'" & DataGridView1.Rows(3).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N42").Value = "'" & DataGridView1.Rows(3).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F43").Value = "'" & DataGridView1.Rows(4).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K43").Value = "'" & DataGridView1.Rows(4).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N43").Value = "'" & DataGridView1.Rows(4).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F44").Value = "'" & DataGridView1.Rows(5).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K44").Value = "'" & DataGridView1.Rows(5).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N44").Value = "'" & DataGridView1.Rows(5).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F45").Value = "'" & DataGridView1.Rows(6).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K45").Value = "'" & DataGridView1.Rows(6).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N45").Value = "'" & DataGridView1.Rows(6).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F46").Value = "'" & DataGridView1.Rows(7).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K46").Value = "'" & DataGridView1.Rows(7).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N46").Value = "'" & DataGridView1.Rows(7).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F47").Value = "'" & DataGridView1.Rows(8).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K47").Value = "'" & DataGridView1.Rows(8).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N47").Value = "'" & DataGridView1.Rows(8).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F48").Value = "'" & DataGridView1.Rows(9).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K48").Value = "'" & DataGridView1.Rows(9).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N48").Value = "'" & DataGridView1.Rows(9).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F49").Value = "'" & DataGridView1.Rows(10).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K49").Value = "'" & DataGridView1.Rows(10).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N49").Value = "'" & DataGridView1.Rows(10).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F50").Value = "'" & DataGridView1.Rows(11).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K50").Value = "'" & DataGridView1.Rows(11).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N50").Value = "'" & DataGridView1.Rows(11).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F51").Value = "'" & DataGridView1.Rows(12).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K51").Value = "'" & DataGridView1.Rows(12).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N51").Value = "'" & DataGridView1.Rows(12).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F52").Value = "'" & DataGridView1.Rows(13).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K52").Value = "'" & DataGridView1.Rows(13).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N52").Value = "'" & DataGridView1.Rows(13).Cells(3).Value
-                Book.Worksheets("Sheet1").Range("F53").Value = "'" & DataGridView1.Rows(14).Cells(1).Value
-                Book.Worksheets("Sheet1").Range("K53").Value = "'" & DataGridView1.Rows(14).Cells(4).Value
-                Book.Worksheets("Sheet1").Range("N53").Value = "'" & DataGridView1.Rows(14).Cells(3).Value
+                    'DB処理
+                    '事前チェック
+                    If Not AccessDB.Connect() Then
+                        MsgBox("DBの接続が失敗しました")
+                    Else
+                        Dim sql As String
+                        ' Only the first row returned is written to the sheet. Sheet row 29 is left
+                        ' untouched in both the D and AA columns.
+                        sql = "SELECT シナリオ1, シナリオ2, シナリオ3, シナリオ4, シナリオ5, シナリオ6, シナリオ7, シナリオ8, シナリオ9, シナリオ10, シナリオ11, シナリオ12, シナリオ13, シナリオ14, シナリオ15, シナリオ16, シナリオ17, シナリオ18, シナリオ19, シナリオ20 FROM proposal WHERE 案件pk = ? AND 提案日 = (SELECT MAX(提案日) FROM proposal WHERE 案件pk = ?) ORDER BY pk"
+                        Dim args As New ArrayList
+                        args.Add(projectData.projectPk)
+                        args.Add(projectData.projectPk)
+                        Dim ret As DataTable
+                        Try
+                            ret = New DataTable
+                            ret = AccessDB.GetDataset(sql, args)
 
-                Book.Worksheets("Sheet1").Range("C57").Value = "'" & TextBox30.Text
+                            '取得できなかった場合の処理
+                            If ret Is Nothing OrElse ret.Rows.Count = 0 Then
+                            Else
+                                'データが取得できた場合の処理
+                                Book.Worksheets("Sheet1").Range("D24").Value = "'" & ret.Rows(0)("シナリオ1")
+                                Book.Worksheets("Sheet1").Range("D25").Value = "'" & ret.Rows(0)("シナリオ2")
+                                Book.Worksheets("Sheet1").Range("D26").Value = "'" & ret.Rows(0)("シナリオ3")
+                                Book.Worksheets("Sheet1").Range("D27").Value = "'" & ret.Rows(0)("シナリオ4")
+                                Book.Worksheets("Sheet1").Range("D28").Value = "'" & ret.Rows(0)("シナリオ5")
+                                Book.Worksheets("Sheet1").Range("D30").Value = "'" & ret.Rows(0)("シナリオ6")
+                                Book.Worksheets("Sheet1").Range("D31").Value = "'" & ret.Rows(0)("シナリオ7")
+                                Book.Worksheets("Sheet1").Range("D32").Value = "'" & ret.Rows(0)("シナリオ8")
+                                Book.Worksheets("Sheet1").Range("D33").Value = "'" & ret.Rows(0)("シナリオ9")
+                                Book.Worksheets("Sheet1").Range("D34").Value = "'" & ret.Rows(0)("シナリオ10")
+                                Book.Worksheets("Sheet1").Range("AA24").Value = "'" & ret.Rows(0)("シナリオ11")
+                                Book.Worksheets("Sheet1").Range("AA25").Value = "'" & ret.Rows(0)("シナリオ12")
+                                Book.Worksheets("Sheet1").Range("AA26").Value = "'" & ret.Rows(0)("シナリオ13")
+                                Book.Worksheets("Sheet1").Range("AA27").Value = "'" & ret.Rows(0)("シナリオ14")
+                                Book.Worksheets("Sheet1").Range("AA28").Value = "'" & ret.Rows(0)("シナリオ15")
+                                Book.Worksheets("Sheet1").Range("AA30").Value = "'" & ret.Rows(0)("シナリオ16")
+                                Book.Worksheets("Sheet1").Range("AA31").Value = "'" & ret.Rows(0)("シナリオ17")
+                                Book.Worksheets("Sheet1").Range("AA32").Value = "'" & ret.Rows(0)("シナリオ18")
+                                Book.Worksheets("Sheet1").Range("AA33").Value = "'" & ret.Rows(0)("シナリオ19")
+                                Book.Worksheets("Sheet1").Range("AA34").Value = "'" & ret.Rows(0)("シナリオ20")
+                            End If
+                        Catch ex As Exception
+                            MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                        '切断する
+                        AccessDB.Disconnect()
+                    End If
 
-                '上書き保存
-                Book.Save()
-                '閉じる
-                Book.Close()
+                    ' Grid row i goes to sheet row 39 + i, with the date in F, 進捗度 in K and 内容 in N.
+                    ' For example, grid row 3 goes to F42, K42 and N42.
+                    Book.Worksheets("Sheet1").Range("F39").Value = "'" & DataGridView1.Rows(0).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K39").Value = "'" & DataGridView1.Rows(0).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N39").Value = "'" & DataGridView1.Rows(0).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F40").Value = "'" & DataGridView1.Rows(1).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K40").Value = "'" & DataGridView1.Rows(1).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N40").Value = "'" & DataGridView1.Rows(1).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F41").Value = "'" & DataGridView1.Rows(2).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K41").Value = "'" & DataGridView1.Rows(2).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N41").Value = "'" & DataGridView1.Rows(2).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F42").Value = "'" & DataGridView1.Rows(3).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K42").Value = "'" & DataGridView1.Rows(3).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N42").Value = "'" & DataGridView1.Rows(3).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F43").Value = "'" & DataGridView1.Rows(4).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K43").Value = "'" & DataGridView1.Rows(4).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N43").Value = "'" & DataGridView1.Rows(4).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F44").Value = "'" & DataGridView1.Rows(5).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K44").Value = "'" & DataGridView1.Rows(5).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N44").Value = "'" & DataGridView1.Rows(5).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F45").Value = "'" & DataGridView1.Rows(6).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K45").Value = "'" & DataGridView1.Rows(6).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N45").Value = "'" & DataGridView1.Rows(6).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F46").Value = "'" & DataGridView1.Rows(7).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K46").Value = "'" & DataGridView1.Rows(7).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N46").Value = "'" & DataGridView1.Rows(7).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F47").Value = "'" & DataGridView1.Rows(8).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K47").Value = "'" & DataGridView1.Rows(8).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N47").Value = "'" & DataGridView1.Rows(8).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F48").Value = "'" & DataGridView1.Rows(9).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K48").Value = "'" & DataGridView1.Rows(9).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N48").Value = "'" & DataGridView1.Rows(9).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F49").Value = "'" & DataGridView1.Rows(10).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K49").Value = "'" & DataGridView1.Rows(10).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N49").Value = "'" & DataGridView1.Rows(10).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F50").Value = "'" & DataGridView1.Rows(11).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K50").Value = "'" & DataGridView1.Rows(11).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N50").Value = "'" & DataGridView1.Rows(11).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F51").Value = "'" & DataGridView1.Rows(12).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K51").Value = "'" & DataGridView1.Rows(12).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N51").Value = "'" & DataGridView1.Rows(12).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F52").Value = "'" & DataGridView1.Rows(13).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K52").Value = "'" & DataGridView1.Rows(13).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N52").Value = "'" & DataGridView1.Rows(13).Cells(3).Value
+                    Book.Worksheets("Sheet1").Range("F53").Value = "'" & DataGridView1.Rows(14).Cells(1).Value
+                    Book.Worksheets("Sheet1").Range("K53").Value = "'" & DataGridView1.Rows(14).Cells(4).Value
+                    Book.Worksheets("Sheet1").Range("N53").Value = "'" & DataGridView1.Rows(14).Cells(3).Value
+
+                    Book.Worksheets("Sheet1").Range("C57").Value = "'" & TextBox30.Text
+
+                    '上書き保存
+                    Book.Save()
+                    '閉じる
+                    Book.Close()
+                Finally
+                    'エクセル終了
+                    excelApp.Quit()
+                End Try
 
             End If
         End If

@@ -6,8 +6,8 @@ Partial Public Class E206
     '商品一覧を保持するハッシュテーブル
 
     ''' <summary>
-    ''' Runs on every close. Yes saves, No closes without saving, Cancel keeps the window open. The
-    ''' database call returns before the Try, so the form still closes after a failed connection.
+    ''' Runs on every close. Yes saves, No closes without saving, Cancel keeps the window open. A
+    ''' failed save keeps the window open too, so the edits are not lost.
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         '「保存する」ボタンを押して保存後にタブを閉じた場合に一応保存する
@@ -27,8 +27,9 @@ Partial Public Class E206
 
         'データベースに接続
         If Not AccessDB.Connect Then
-            ' e.Cancel is not set, so the window closes and the edits are not saved.
+            ' e.Cancel keeps the window open, so the edits are not lost.
             MsgBox("DBの接続が失敗しました")
+            e.Cancel = True
             Exit Sub
         End If
 
@@ -76,17 +77,19 @@ Partial Public Class E206
             ' instead.
             list.Add(Date.Now.ToString("yyyy/MM/dd"))
             list.Add(Me.TextBox77.Text)
-            ' ComboBox2 must have a selected item. SelectedItem.ToString is called with no check,
-            ' and this is outside the Try.
-            list.Add(Me.ComboBox2.SelectedItem.ToString)
+            ' The text of ComboBox2, so that a typed area or no choice saves as it is shown.
+            list.Add(Me.ComboBox2.Text)
             ' The "?" placeholders are positional. Every value must be added in exactly the column
-            ' order of the SQL above: 69 values for the insert and 68 for the update.
+            ' order of the SQL above: 69 values for the insert and 68 for the update. A group with
+            ' no checked button adds an empty type, so the later values keep their places.
             If True = Me.RadioButton1.Checked Then
                 list.Add(Me.RadioButton1.Text)
             ElseIf True = Me.RadioButton2.Checked Then
                 list.Add(Me.RadioButton2.Text)
             ElseIf True = Me.RadioButton3.Checked Then
                 list.Add(Me.RadioButton3.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton4.Checked Then
@@ -95,6 +98,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton5.Text)
             ElseIf True = Me.RadioButton6.Checked Then
                 list.Add(Me.RadioButton6.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton7.Checked Then
@@ -103,6 +108,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton8.Text)
             ElseIf True = Me.RadioButton9.Checked Then
                 list.Add(Me.RadioButton9.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton10.Checked Then
@@ -111,6 +118,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton11.Text)
             ElseIf True = Me.RadioButton12.Checked Then
                 list.Add(Me.RadioButton12.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton13.Checked Then
@@ -119,6 +128,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton14.Text)
             ElseIf True = Me.RadioButton15.Checked Then
                 list.Add(Me.RadioButton15.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton16.Checked Then
@@ -127,6 +138,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton17.Text)
             ElseIf True = Me.RadioButton18.Checked Then
                 list.Add(Me.RadioButton18.Text)
+            Else
+                list.Add("")
             End If
 
             'シナリオpkリスト
@@ -154,8 +167,8 @@ Partial Public Class E206
             Next
 
             list.Add(Me.TextBox101.Text) '提携先名称
-            ' ComboBox1 must have a selected item, for the same reason as ComboBox2.
-            list.Add(Me.ComboBox1.SelectedItem.ToString) '敬称
+            ' The text of ComboBox1, as for ComboBox2.
+            list.Add(Me.ComboBox1.Text) '敬称
             ' 提出日 is saved as the text typed, with no date parsing.
             list.Add(Me.TextBox102.Text) '提出日
 
@@ -275,15 +288,16 @@ Partial Public Class E206
             ' from the leading date and the trailing key, the order matches the insert exactly, so
             ' any new column must be added in both branches.
             list.Add(Me.TextBox77.Text)
-            list.Add(Me.ComboBox2.SelectedItem.ToString)
-            ' Same rule as the insert: each group needs one checked button, or the later values
-            ' shift.
+            list.Add(Me.ComboBox2.Text)
+            ' Same rule as the insert: a group with no checked button adds an empty type.
             If True = Me.RadioButton1.Checked Then
                 list.Add(Me.RadioButton1.Text)
             ElseIf True = Me.RadioButton2.Checked Then
                 list.Add(Me.RadioButton2.Text)
             ElseIf True = Me.RadioButton3.Checked Then
                 list.Add(Me.RadioButton3.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton4.Checked Then
@@ -292,6 +306,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton5.Text)
             ElseIf True = Me.RadioButton6.Checked Then
                 list.Add(Me.RadioButton6.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton7.Checked Then
@@ -300,6 +316,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton8.Text)
             ElseIf True = Me.RadioButton9.Checked Then
                 list.Add(Me.RadioButton9.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton10.Checked Then
@@ -308,6 +326,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton11.Text)
             ElseIf True = Me.RadioButton12.Checked Then
                 list.Add(Me.RadioButton12.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton13.Checked Then
@@ -316,6 +336,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton14.Text)
             ElseIf True = Me.RadioButton15.Checked Then
                 list.Add(Me.RadioButton15.Text)
+            Else
+                list.Add("")
             End If
 
             If True = Me.RadioButton16.Checked Then
@@ -324,6 +346,8 @@ Partial Public Class E206
                 list.Add(Me.RadioButton17.Text)
             ElseIf True = Me.RadioButton18.Checked Then
                 list.Add(Me.RadioButton18.Text)
+            Else
+                list.Add("")
             End If
 
             'シナリオpkリスト
@@ -346,8 +370,8 @@ Partial Public Class E206
             Next
 
             list.Add(Me.TextBox101.Text) '提携先名称
-            ' ComboBox1 must have a selected item here too.
-            list.Add(Me.ComboBox1.SelectedItem.ToString) '敬称
+            ' The text of ComboBox1 here too.
+            list.Add(Me.ComboBox1.Text) '敬称
             list.Add(Me.TextBox102.Text) '提出日
 
             list.Add(Me.TextBox103.Text) 'はじめに
@@ -392,8 +416,7 @@ Partial Public Class E206
 
         End If
 
-        ' A False result and a thrown exception both only show a message. e.Cancel stays unset, so
-        ' the window closes either way.
+        ' A False result and a thrown exception both show a message and keep the window open.
         Try
             'SQL実行
             If AccessDB.ExecuteSql(sql, list) Then
@@ -402,11 +425,13 @@ Partial Public Class E206
             Else
                 '失敗した場合
                 MessageBox.Show("データ更新に失敗しました。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                e.Cancel = True
             End If
         Catch ex As Exception
             ' Shows the exception text to the user. Execution then continues to Disconnect, which
             ' also runs after a False result.
             MessageBox.Show(ex.Message, "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            e.Cancel = True
         End Try
 
         'データベースとの接続を切る

@@ -52,8 +52,12 @@ Partial Public Class E206
                         ' the last row's values, while the three lists gain 6, 20 and 3 entries
                         ' per row.
                         For count = 0 To rowCount Step 1
-                            ' A DBNull column cannot convert to String and throws. The Catch below
-                            ' then skips every field after it in this row.
+                            ' 空の列（NULL）は、文字列は空文字、pkは空きスロットの0として読む
+                            For Each column As DataColumn In dt.Columns
+                                If IsDBNull(dt.Rows(count)(column)) Then
+                                    dt.Rows(count)(column) = If(column.DataType Is GetType(String), "", 0)
+                                End If
+                            Next
                             TextBox77.Text = dt.Rows(count)("メモ")
                             ' ComboBox2.Text set here becomes the first parameter of the client
                             ' type query below, so this load must run before that query.
@@ -274,9 +278,8 @@ Partial Public Class E206
                         ' Fixed 20 slots assume scenarioTemp was filled from exactly one proposal
                         ' row. The hashtable puts each sentence back in its saved column slot,
                         ' because IN returns rows in no set order. A stored pk with no scenario
-                        ' row yields Nothing, so the .sentence reads below throw and the Catch
-                        ' leaves the remaining check boxes unchanged. Two slots holding the same
-                        ' pk share one ScenarioData.
+                        ' row, such as 0 for a deleted slot, yields Nothing and leaves its check
+                        ' box blank. Two slots holding the same pk share one ScenarioData.
                         For i = 0 To 19 Step 1
                             scenarioTable.Add(i, scenarioHashtable.Item(scenarioTemp(i).ToString))
                         Next
@@ -284,26 +287,26 @@ Partial Public Class E206
 
                         ' Slots 10 to 19 use CheckBox42 to 51 because CheckBox39 to 41 hold the
                         ' products.
-                        CheckBox29.Text = scenarioTable.Item(0).sentence
-                        CheckBox30.Text = scenarioTable.Item(1).sentence
-                        CheckBox31.Text = scenarioTable.Item(2).sentence
-                        CheckBox32.Text = scenarioTable.Item(3).sentence
-                        CheckBox33.Text = scenarioTable.Item(4).sentence
-                        CheckBox34.Text = scenarioTable.Item(5).sentence
-                        CheckBox35.Text = scenarioTable.Item(6).sentence
-                        CheckBox36.Text = scenarioTable.Item(7).sentence
-                        CheckBox37.Text = scenarioTable.Item(8).sentence
-                        CheckBox38.Text = scenarioTable.Item(9).sentence
-                        CheckBox42.Text = scenarioTable.Item(10).sentence
-                        CheckBox43.Text = scenarioTable.Item(11).sentence
-                        CheckBox44.Text = scenarioTable.Item(12).sentence
-                        CheckBox45.Text = scenarioTable.Item(13).sentence
-                        CheckBox46.Text = scenarioTable.Item(14).sentence
-                        CheckBox47.Text = scenarioTable.Item(15).sentence
-                        CheckBox48.Text = scenarioTable.Item(16).sentence
-                        CheckBox49.Text = scenarioTable.Item(17).sentence
-                        CheckBox50.Text = scenarioTable.Item(18).sentence
-                        CheckBox51.Text = scenarioTable.Item(19).sentence
+                        CheckBox29.Text = scenarioTable.Item(0)?.sentence
+                        CheckBox30.Text = scenarioTable.Item(1)?.sentence
+                        CheckBox31.Text = scenarioTable.Item(2)?.sentence
+                        CheckBox32.Text = scenarioTable.Item(3)?.sentence
+                        CheckBox33.Text = scenarioTable.Item(4)?.sentence
+                        CheckBox34.Text = scenarioTable.Item(5)?.sentence
+                        CheckBox35.Text = scenarioTable.Item(6)?.sentence
+                        CheckBox36.Text = scenarioTable.Item(7)?.sentence
+                        CheckBox37.Text = scenarioTable.Item(8)?.sentence
+                        CheckBox38.Text = scenarioTable.Item(9)?.sentence
+                        CheckBox42.Text = scenarioTable.Item(10)?.sentence
+                        CheckBox43.Text = scenarioTable.Item(11)?.sentence
+                        CheckBox44.Text = scenarioTable.Item(12)?.sentence
+                        CheckBox45.Text = scenarioTable.Item(13)?.sentence
+                        CheckBox46.Text = scenarioTable.Item(14)?.sentence
+                        CheckBox47.Text = scenarioTable.Item(15)?.sentence
+                        CheckBox48.Text = scenarioTable.Item(16)?.sentence
+                        CheckBox49.Text = scenarioTable.Item(17)?.sentence
+                        CheckBox50.Text = scenarioTable.Item(18)?.sentence
+                        CheckBox51.Text = scenarioTable.Item(19)?.sentence
 
                     End If
 

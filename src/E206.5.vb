@@ -140,8 +140,8 @@ Partial Public Class E206
     Public Sub openPpt()
 
         ' PowerPoint is created late-bound from its ProgID and cast to the interop type. The
-        ' instance is made visible before any file is opened, so it stays open and visible even
-        ' when ComboBox3 holds none of the four template names.
+        ' instance is made visible before any file is opened, and is quit again when ComboBox3
+        ' holds none of the four template names.
         Dim pptApp As PowerPoint.Application = DirectCast(CreateObject("PowerPoint.Application"), PowerPoint.Application)
         pptApp.Visible = MsoTriState.msoTrue
         Dim pptPres As PowerPoint.Presentation
@@ -485,6 +485,9 @@ Partial Public Class E206
                 Next
                 pptPres.PrintOptions.FitToPage = MsoTriState.msoTrue
 
+            Case Else
+                ' テンプレートが選択されていない場合はPowerPointを終了する
+                pptApp.Quit()
         End Select
 
     End Sub
@@ -513,25 +516,23 @@ Partial Public Class E206
             For i As Integer = 0 To 4
                 Select Case i
                     Case 0
-                        ' Boxes are compared by their Text, not by reference. A box whose Text
-                        ' matches the sender's is left checked.
-                        If check.Text <> CheckBox29.Text Then
+                        If check IsNot CheckBox29 Then
                             CheckBox29.Checked = False
                         End If
                     Case 1
-                        If check.Text <> CheckBox30.Text Then
+                        If check IsNot CheckBox30 Then
                             CheckBox30.Checked = False
                         End If
                     Case 2
-                        If check.Text <> CheckBox31.Text Then
+                        If check IsNot CheckBox31 Then
                             CheckBox31.Checked = False
                         End If
                     Case 3
-                        If check.Text <> CheckBox32.Text Then
+                        If check IsNot CheckBox32 Then
                             CheckBox32.Checked = False
                         End If
                     Case 4
-                        If check.Text <> CheckBox33.Text Then
+                        If check IsNot CheckBox33 Then
                             CheckBox33.Checked = False
                         End If
                 End Select

@@ -20,25 +20,23 @@ Partial Public Class E206
             For i As Integer = 0 To 4
                 Select Case i
                     Case 0
-                        ' Members are matched by Text, not by reference, so any box whose label
-                        ' equals the sender's, blank labels included, is left checked.
-                        If cb.Text <> CheckBox34.Text Then
+                        If cb IsNot CheckBox34 Then
                             CheckBox34.Checked = False
                         End If
                     Case 1
-                        If cb.Text <> CheckBox35.Text Then
+                        If cb IsNot CheckBox35 Then
                             CheckBox35.Checked = False
                         End If
                     Case 2
-                        If cb.Text <> CheckBox36.Text Then
+                        If cb IsNot CheckBox36 Then
                             CheckBox36.Checked = False
                         End If
                     Case 3
-                        If cb.Text <> CheckBox37.Text Then
+                        If cb IsNot CheckBox37 Then
                             CheckBox37.Checked = False
                         End If
                     Case 4
-                        If cb.Text <> CheckBox38.Text Then
+                        If cb IsNot CheckBox38 Then
                             CheckBox38.Checked = False
                         End If
                 End Select
@@ -61,15 +59,15 @@ Partial Public Class E206
             For i As Integer = 0 To 2
                 Select Case i
                     Case 0
-                        If cb.Text <> CheckBox39.Text Then
+                        If cb IsNot CheckBox39 Then
                             CheckBox39.Checked = False
                         End If
                     Case 1
-                        If cb.Text <> CheckBox40.Text Then
+                        If cb IsNot CheckBox40 Then
                             CheckBox40.Checked = False
                         End If
                     Case 2
-                        If cb.Text <> CheckBox41.Text Then
+                        If cb IsNot CheckBox41 Then
                             CheckBox41.Checked = False
                         End If
                 End Select
@@ -94,23 +92,23 @@ Partial Public Class E206
             For i As Integer = 0 To 4
                 Select Case i
                     Case 0
-                        If cb.Text <> CheckBox42.Text Then
+                        If cb IsNot CheckBox42 Then
                             CheckBox42.Checked = False
                         End If
                     Case 1
-                        If cb.Text <> CheckBox43.Text Then
+                        If cb IsNot CheckBox43 Then
                             CheckBox43.Checked = False
                         End If
                     Case 2
-                        If cb.Text <> CheckBox44.Text Then
+                        If cb IsNot CheckBox44 Then
                             CheckBox44.Checked = False
                         End If
                     Case 3
-                        If cb.Text <> CheckBox45.Text Then
+                        If cb IsNot CheckBox45 Then
                             CheckBox45.Checked = False
                         End If
                     Case 4
-                        If cb.Text <> CheckBox46.Text Then
+                        If cb IsNot CheckBox46 Then
                             CheckBox46.Checked = False
                         End If
                 End Select
@@ -135,23 +133,23 @@ Partial Public Class E206
             For i As Integer = 0 To 4
                 Select Case i
                     Case 0
-                        If cb.Text <> CheckBox47.Text Then
+                        If cb IsNot CheckBox47 Then
                             CheckBox47.Checked = False
                         End If
                     Case 1
-                        If cb.Text <> CheckBox48.Text Then
+                        If cb IsNot CheckBox48 Then
                             CheckBox48.Checked = False
                         End If
                     Case 2
-                        If cb.Text <> CheckBox49.Text Then
+                        If cb IsNot CheckBox49 Then
                             CheckBox49.Checked = False
                         End If
                     Case 3
-                        If cb.Text <> CheckBox50.Text Then
+                        If cb IsNot CheckBox50 Then
                             CheckBox50.Checked = False
                         End If
                     Case 4
-                        If cb.Text <> CheckBox51.Text Then
+                        If cb IsNot CheckBox51 Then
                             CheckBox51.Checked = False
                         End If
                 End Select
@@ -323,9 +321,8 @@ Partial Public Class E206
             t = CheckBox34.Text
             CheckBox34.Text = CheckBox35.Text
             CheckBox35.Text = t
-            ' The source is unchecked here before the target is checked. Checking CheckBox34 runs
-            ' the group handler, which skips boxes with the same Text, so without this line two
-            ' boxes with equal labels would both stay checked.
+            ' The source is unchecked here before the target is checked, so only the moved entry
+            ' stays checked.
             CheckBox35.Checked = False
             CheckBox34.Checked = True
 

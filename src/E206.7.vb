@@ -302,8 +302,8 @@ Partial Public Class E206
 
     '誕生日は文字列をｙ/MM/dd形式にする処理
     Private Sub TextBox102_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox102.KeyUp
-        'スラッシュを挿入する
-        If TextBox102.Text.Trim.Length = 4 OrElse TextBox102.Text.Trim.Length = 7 Then
+        'スラッシュを挿入する（BackSpaceでスラッシュを消した場合は挿入しない）
+        If e.KeyCode <> Keys.Back AndAlso (TextBox102.Text.Trim.Length = 4 OrElse TextBox102.Text.Trim.Length = 7) Then
             ' A slash goes in after the year and after the month. Typing the fourth digit of
             ' "1234" gives "1234/", and typing "1234/56" gives "1234/56/". Slashes only come from
             ' here, because KeyPress rejects a typed "/".

@@ -607,7 +607,7 @@ Partial Class E206
         Me.GroupBox56.Size = New System.Drawing.Size(350, 120)
         Me.GroupBox56.TabIndex = 7
         Me.GroupBox56.TabStop = False
-        Me.GroupBox56.Text = "■開発者規模"
+        Me.GroupBox56.Text = "■施設形態"
         '
         'GroupBox10
         '
@@ -837,7 +837,7 @@ Partial Class E206
         Me.GroupBox55.Size = New System.Drawing.Size(350, 120)
         Me.GroupBox55.TabIndex = 6
         Me.GroupBox55.TabStop = False
-        Me.GroupBox55.Text = "■施設形態"
+        Me.GroupBox55.Text = "■開発者規模"
         '
         'RadioButton15
         '

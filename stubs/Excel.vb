@@ -6,6 +6,10 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks
+
+        ' Ends Excel. The stand-in runs no process, and ClosedXML holds no file open between calls.
+        Public Sub Quit()
+        End Sub
     End Class
 
     Public Class Workbooks

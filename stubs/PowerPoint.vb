@@ -23,6 +23,10 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
     Public Class Application
         Public Property Visible As Microsoft.Office.Core.MsoTriState
         Public ReadOnly Property Presentations As New Presentations
+
+        ' Ends PowerPoint. The stand-in runs no process and keeps no file open.
+        Public Sub Quit()
+        End Sub
     End Class
 
     Public Class Presentations
