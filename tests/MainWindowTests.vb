@@ -23,9 +23,9 @@ Public Class MainWindowTests
         Dim main As E203 = Screens.SignedIn()
         main.TextBox15.Text = "青葉"
         Ui.Click(main.Button4)
-        Same("生産管理刷新,検査記録", Names(main.DataGridView1, 3), "projects of 青葉工業")
-        Same("課題確認", main.DataGridView1.Rows(0).Cells(6).Value, "progress label")
-        Same("確実(Ａ)", main.DataGridView1.Rows(0).Cells(7).Value, "probability label")
+        Same("検査記録,生産管理刷新", Names(main.DataGridView1, 3), "projects of 青葉工業, the furthest progress first")
+        Same("課題確認", main.DataGridView1.Rows(1).Cells(6).Value, "progress label")
+        Same("確実(Ａ)", main.DataGridView1.Rows(1).Cells(7).Value, "probability label")
         Same("\150000", main.TextBox6.Text, "order total")
         Same("\210000", main.TextBox7.Text, "quote total")
 
@@ -35,13 +35,13 @@ Public Class MainWindowTests
         Same("在庫見える化", Names(main.DataGridView1, 3), "progress exactly 見積提案")
         main.RadioButton7.Checked = True
         Ui.Click(main.Button4)
-        Same("在庫見える化,検査記録", Names(main.DataGridView1, 3), "progress 見積提案 or later")
+        Same("検査記録,在庫見える化", Names(main.DataGridView1, 3), "progress 見積提案 or later")
 
         main.ComboBox4.SelectedIndex = 0
         main.ComboBox3.SelectedIndex = 3
         main.RadioButton5.Checked = True
         Ui.Click(main.Button4)
-        Same("在庫見える化,検査記録", Names(main.DataGridView1, 3), "probability 有利 or less likely")
+        Same("検査記録,在庫見える化", Names(main.DataGridView1, 3), "probability 有利 or less likely")
         main.RadioButton6.Checked = True
         Ui.Click(main.Button4)
         Same("在庫見える化", Names(main.DataGridView1, 3), "probability exactly 有利")
@@ -51,7 +51,7 @@ Public Class MainWindowTests
         main.TextBox1.Text = "250000"
         main.TextBox2.Text = "150000"
         Ui.Click(main.Button4)
-        Same("生産管理刷新,在庫見える化", Names(main.DataGridView1, 3), "order and quote amount ranges")
+        Same("在庫見える化,生産管理刷新", Names(main.DataGridView1, 3), "order and quote amount ranges")
         main.TextBox5.Text = "200000"
         main.TextBox10.Text = "製造"
         main.TextBox14.Text = "刷新"
@@ -86,25 +86,30 @@ Public Class MainWindowTests
 
     Public Shared Sub ProjectCsvHasTheMeetingsAndTheLatestProposal()
         SeedProjects()
-        Exec("INSERT INTO business (回数, 日付, 内容, 進捗度, 提案, 案件pk) VALUES ('1回目', '2026/11/01', '初回訪問', 1, 'False', 1), ('2回目', '2026/11/20', '課題ヒアリング', 2, 'True', 1)")
+        Exec("INSERT INTO business (回数, 日付, 内容, 進捗度, 提案, 案件pk) VALUES ('1回目', '2026/11/01', '初回""訪問""', 1, 'False', 1), ('2回目', '2026/11/20', '課題ヒアリング', 2, 'True', 1)")
+        For i As Integer = 1 To 16
+            Exec("INSERT INTO business (回数, 日付, 内容, 進捗度, 提案, 案件pk) VALUES (?, '', '', 0, 'False', 2)", i & "回目")
+        Next
         Exec("INSERT INTO proposal (提案日, 提案領域, メモ, 担当者名, 顧客タイプ1, はじめに, シナリオ1, シナリオ20, 案件pk) VALUES ('2026/11/21', '製造', '初回提案', '佐藤一郎', '受注生産', 'ご挨拶', '問題A', 'サポートE', 1)")
         Dim main As E203 = Screens.SignedIn()
         Ui.Click(main.Button4)
-        main.DataGridView1.ClearSelection()
-        Ui.SelectRow(main.DataGridView1, 0)
-        main.DataGridView1.Rows(2).Selected = True
+        main.DataGridView1.SelectAll()
         Dim file As String = Path.Combine(Path.GetTempPath(), "案件一覧-" & Guid.NewGuid().ToString("N") & ".csv")
         Ui.ChooseFile(file)
         Ui.Click(main.Button5)
 
         Dim lines() As String = IO.File.ReadAllLines(file, Encoding.Default)
-        Same(3, lines.Length, "header and two projects")
+        Same(4, lines.Length, "header and three projects")
+        For Each line As String In lines
+            Same(102, line.Split({""","""}, StringSplitOptions.None).Length, "fields under the header, 15 meetings whatever their number: " & line)
+        Next
         Check(lines(0).StartsWith("""顧客会社名"",""顧客_業種"",""案件名"""), "header")
         Dim first As String = lines.First(Function(l) l.Contains("生産管理刷新"))
         Check(first.StartsWith("""青葉工業"",""製造業"",""生産管理刷新"",""本社工場"",""老舗"",""1"",""生産管理"",""100000"",""150000"",""2026/12"",""予算確保"",""佐藤一郎"","), first)
-        Check(first.Contains("""佐藤一郎"",""2026/11/01"",""False"",""初回訪問"",""情報収集"",""2026/11/20"",""True"",""課題ヒアリング"",""課題確認"",""2026/11/21"",""製造"",""初回提案"",""受注生産"""), first)
+        Check(first.Contains("""佐藤一郎"",""2026/11/01"",""False"",""初回""""訪問"""""",""情報収集"",""2026/11/20"",""True"",""課題ヒアリング"",""課題確認""," &
+                             String.Concat(Enumerable.Repeat(""""",", 52)) & """2026/11/21"",""製造"",""初回提案"",""受注生産"""), first)
         Check(first.EndsWith("""問題A""" & String.Concat(Enumerable.Repeat(",""""", 18)) & ",""サポートE"""), first)
-        Check(lines.Any(Function(l) l.StartsWith("""青葉工業"",""製造業"",""検査記録""")), "the second selected project")
+        Check(lines.Any(Function(l) l.StartsWith("""青葉工業"",""製造業"",""検査記録""")), "a selected project without meetings")
     End Sub
 
     Public Shared Sub ProfileSaveChecksTheRequiredFieldsAndUpdatesTheRow()
@@ -269,6 +274,33 @@ Public Class MainWindowTests
         Ui.Click(main.Button12)
         Check(File.Exists(kept), "the image of the product left is kept")
         Same("青葉工業|在庫管理", Scalar("SELECT 会社名 FROM client") & "|" & Scalar("SELECT 商品名 FROM product"), "no row is changed")
+    End Sub
+
+    Public Shared Sub WithoutTheDatabaseAProductKeepsItsImage()
+        Dim kept As String = Path.Combine(Environment.CurrentDirectory, "img", Path.GetFileName(MakeImage("元画像" & Guid.NewGuid().ToString("N") & ".jpg", Drawing.Color.Red)))
+        File.Copy(Path.Combine(Path.GetTempPath(), Path.GetFileName(kept)), kept)
+        Exec("INSERT INTO product (商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3) VALUES ('在庫管理', '開発', ?, ?, '', '', '')",
+             "\img\" & Path.GetFileName(kept), Path.GetFileName(kept))
+        Dim main As E203 = Screens.SignedIn()
+        main.TabControl1.SelectedIndex = 3
+        main.ComboBox1.SelectedIndex = 0
+        Ui.Raise(main.ComboBox1, "OnSelectionChangeCommitted")
+        Ui.ChooseRow(main.DataGridView3, 0)
+        Dim replacement As String = "差替" & Guid.NewGuid().ToString("N") & ".jpg"
+        Ui.ChooseFile(MakeImage(replacement, Drawing.Color.Blue))
+        Ui.Click(main.Button13)
+        StaticProperties.connectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Path.Combine(Path.GetTempPath(), "no-such-eteian.db")
+        Ui.Answer(DialogResult.Yes, "変更します")
+        Ui.Answer(DialogResult.OK, "DBの接続が失敗しました")
+        Ui.Click(main.Button12)
+        Check(File.Exists(kept), "a failed update keeps the image of the row")
+        Check(Not File.Exists(Path.Combine(Environment.CurrentDirectory, "img", replacement)), "and drops the copy")
+
+        Ui.ChooseRow(main.DataGridView3, 0)
+        Ui.Answer(DialogResult.Yes, "削除します")
+        Ui.Answer(DialogResult.OK, "DBの接続が失敗しました")
+        Ui.Click(main.Button14)
+        Check(File.Exists(kept), "a failed delete keeps the image of the row")
     End Sub
 
     Public Shared Sub ProductChecksNeedANameAnAreaAndAnImage()

@@ -142,6 +142,32 @@ Public Class ProjectTests
         Same("決裁待ち", Scalar("SELECT 進捗課題 FROM project"), "No discards")
     End Sub
 
+    Public Shared Sub AFailedSaveIsReportedAttachesNoMeetingsAndKeepsTheWindow()
+        SeedProject()
+        Exec("CREATE TRIGGER refuse BEFORE INSERT ON project BEGIN SELECT RAISE(ABORT, '書き込めません'); END")
+        Dim main As E203 = Screens.SignedIn()
+        Ui.Expect(Of E204)(Sub(d)
+                               Ui.Expect(Of E205)(Sub(c)
+                                                      Ui.Click(c.Button1)
+                                                      Ui.SelectRow(c.DataGridView1, 0)
+                                                      Ui.Click(c.Button2)
+                                                  End Sub)
+                               Ui.Click(d.Button2)
+                               d.TextBox24.Text = "検査記録"
+                               Ui.Answer(DialogResult.Yes, "保存します")
+                               Ui.Answer(DialogResult.OK, "データ更新に失敗しました。")
+                               Ui.Click(d.Button1)
+                               Ui.Answer(DialogResult.Yes, "終了する前に保存しますか？")
+                               Ui.Answer(DialogResult.OK, "データ更新に失敗しました。")
+                               d.Close()
+                               Check(d.Visible, "a failed save on closing keeps the window")
+                               Ui.Answer(DialogResult.No, "終了する前に保存しますか？")
+                               d.Close()
+                           End Sub)
+        Ui.Click(main.Button1)
+        Same(15, Scalar("SELECT COUNT(*) FROM business"), "no meetings are attached to the existing project")
+    End Sub
+
     Public Shared Sub AProjectIsDeleted()
         SeedProject()
         Dim main As E203 = Screens.SignedIn()
@@ -155,12 +181,18 @@ Public Class ProjectTests
     End Sub
 
     Public Shared Sub TheSalesReportHoldsTheProjectItsProposalAndMeetings()
+        Exec("INSERT INTO proposal (提案日, シナリオ1, 案件pk) VALUES ('2026/11/21', '他案件の問題', 2)")
         SeedProject()
         Dim main As E203 = Screens.SignedIn()
         Dim file As String = Path.Combine(Path.GetTempPath(), "営業報告書-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim second As String = Path.Combine(Path.GetTempPath(), "営業報告書-" & Guid.NewGuid().ToString("N") & ".xlsx")
         OpenFirstProject(main, Sub(d)
                                    Ui.Answer(DialogResult.OK, "営業報告書を作成しますか？")
                                    Ui.ChooseFile(file)
+                                   Ui.Click(d.Button13)
+                                   d.ComboBox1.SelectedIndex = -1
+                                   Ui.Answer(DialogResult.OK, "営業報告書を作成しますか？")
+                                   Ui.ChooseFile(second)
                                    Ui.Click(d.Button13)
                                    Ui.Answer(DialogResult.No, "終了する前に保存しますか？")
                                    d.Close()
@@ -181,6 +213,9 @@ Public Class ProjectTests
             Same("サポートE", sheet.Cell("AA34").GetString(), "twentieth scenario")
             Same("初回訪問", sheet.Cell("N39").GetString(), "first meeting content")
             Same("予算確保", sheet.Cell("C57").GetString(), "progress issue")
+        End Using
+        Using book As New XLWorkbook(second)
+            Same("|青葉工業", book.Worksheet("Sheet1").Cell("AJ9").GetString() & "|" & book.Worksheet("Sheet1").Cell("I9").GetString(), "no probability chosen")
         End Using
     End Sub
 End Class

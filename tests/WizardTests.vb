@@ -195,6 +195,43 @@ Public Class WizardTests
         Same("1|二回目", Scalar("SELECT COUNT(*) FROM proposal") & "|" & Scalar("SELECT メモ FROM proposal"), "continuing updates the same proposal")
     End Sub
 
+    Public Shared Sub ASaveWithAnOpenChoiceKeepsEveryColumnInPlaceAndAFailedOneKeepsTheWindow()
+        Screens.Wizard(0, Nothing, Sub(w)
+                                       For Each rb As RadioButton In {w.RadioButton2, w.RadioButton8, w.RadioButton11, w.RadioButton14, w.RadioButton17}
+                                           rb.Checked = True
+                                       Next
+                                       w.RadioButton4.Checked = False
+                                       Check(Not (w.RadioButton5.Checked OrElse w.RadioButton6.Checked), "the second group has no type chosen")
+                                       w.ComboBox1.Text = "各位"
+                                       w.TextBox102.Text = "2026"
+                                       Ui.Raise(w.TextBox102, "OnKeyUp", New KeyEventArgs(Keys.D6))
+                                       Same("2026/", w.TextBox102.Text, "the slash after the year")
+                                       w.TextBox102.Text = "2026"
+                                       Ui.Raise(w.TextBox102, "OnKeyUp", New KeyEventArgs(Keys.Back))
+                                       Same("2026", w.TextBox102.Text, "a slash erased with Backspace stays erased")
+                                       Exec("CREATE TRIGGER refuse BEFORE INSERT ON proposal BEGIN SELECT RAISE(ABORT, '書き込めません'); END")
+                                       Ui.Answer(DialogResult.Yes, "終了する前に保存しますか？")
+                                       Ui.Answer(DialogResult.OK, "データ更新に失敗しました。")
+                                       w.Close()
+                                       Check(w.Visible, "a failed save keeps the window")
+                                       Exec("DROP TRIGGER refuse")
+                                       Ui.Answer(DialogResult.Yes, "終了する前に保存しますか？")
+                                       Ui.Answer(DialogResult.OK, "提案情報を保存しました。")
+                                       w.Close()
+                                   End Sub)
+        Dim row As DataRow = Query("SELECT * FROM proposal").Rows(0)
+        Same("用途（原料・材料）||実験業務|各位|2026|青葉工業", String.Join("|", row("顧客タイプ1"), row("顧客タイプ2"), row("顧客タイプ3"), row("敬称"), row("提出日"), row("提携先名称")), "the type left unchosen is empty and the later columns keep their places")
+    End Sub
+
+    Public Shared Sub AProposalWithEmptyColumnsIsContinued()
+        Exec("INSERT INTO proposal (提案日, 提案領域, 顧客タイプ1, シナリオ1pk, シナリオ1, 案件pk) VALUES ('2026/11/21', '開発', '用途（原料・材料）', 2, '手直しした問題点', 1)")
+        Screens.Wizard(1, "1", Sub(w)
+                                   Check(w.RadioButton2.Checked, "the saved type is chosen")
+                                   Same(Scalar("SELECT 文 FROM scenario WHERE pk = 2") & "||手直しした問題点|", Texts(w.CheckBox29, w.CheckBox30, w.TextBox104, w.TextBox77), "the saved scenario, empty slots and memo")
+                                   Leave(w)
+                               End Sub)
+    End Sub
+
     Public Shared Sub ContinuingAProposalOfAnotherAreaShowsItsTypes()
         Dim saved As String = ""
         Screens.Wizard(0, Nothing, Sub(w)
