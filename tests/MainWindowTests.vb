@@ -242,12 +242,19 @@ Public Class MainWindowTests
         Check(Not File.Exists(second), "and its image file")
     End Sub
 
-    Public Shared Sub AfterADeleteAnUpdateAsksForARowAgain()
-        Exec("INSERT INTO client (会社名, 業種, 特記事項) VALUES ('青葉工業', '製造業', ''), ('緑商会', '卸売業', '')")
+    ' The product 在庫管理 of 開発 with its image under the program's image folder.
+    Private Shared Function SeedProductWithImage() As String
         Dim kept As String = Path.Combine(Environment.CurrentDirectory, "img", Path.GetFileName(MakeImage("残る" & Guid.NewGuid().ToString("N") & ".jpg", Drawing.Color.Red)))
         File.Copy(Path.Combine(Path.GetTempPath(), Path.GetFileName(kept)), kept)
-        Exec("INSERT INTO product (商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3) VALUES ('在庫管理', '開発', ?, ?, '', '', ''), ('生産管理', '開発', '\img\none.jpg', 'none.jpg', '', '', '')",
+        Exec("INSERT INTO product (商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3) VALUES ('在庫管理', '開発', ?, ?, '', '', '')",
              "\img\" & Path.GetFileName(kept), Path.GetFileName(kept))
+        Return kept
+    End Function
+
+    Public Shared Sub AfterADeleteAnUpdateAsksForARowAgain()
+        Exec("INSERT INTO client (会社名, 業種, 特記事項) VALUES ('青葉工業', '製造業', ''), ('緑商会', '卸売業', '')")
+        Dim kept As String = SeedProductWithImage()
+        Exec("INSERT INTO product (商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3) VALUES ('生産管理', '開発', '\img\none.jpg', 'none.jpg', '', '', '')")
         Dim main As E203 = Screens.SignedIn()
         main.TabControl1.SelectedIndex = 2
         Ui.Click(main.Button10)
@@ -277,10 +284,7 @@ Public Class MainWindowTests
     End Sub
 
     Public Shared Sub WithoutTheDatabaseAProductKeepsItsImage()
-        Dim kept As String = Path.Combine(Environment.CurrentDirectory, "img", Path.GetFileName(MakeImage("元画像" & Guid.NewGuid().ToString("N") & ".jpg", Drawing.Color.Red)))
-        File.Copy(Path.Combine(Path.GetTempPath(), Path.GetFileName(kept)), kept)
-        Exec("INSERT INTO product (商品名, 提案領域, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3) VALUES ('在庫管理', '開発', ?, ?, '', '', '')",
-             "\img\" & Path.GetFileName(kept), Path.GetFileName(kept))
+        Dim kept As String = SeedProductWithImage()
         Dim main As E203 = Screens.SignedIn()
         main.TabControl1.SelectedIndex = 3
         main.ComboBox1.SelectedIndex = 0
