@@ -18,9 +18,9 @@ Partial Public Class E206
             sql = "SELECT 大タイプ, 領域, タイプ, 提案領域 FROM client_type "
 
             Dim habdlArray As ArrayList = New ArrayList
-            ' SelectedItem has to be set before this runs. This line is outside the Try, so a null
-            ' here skips both the error message and Disconnect.
-            habdlArray.Add(ComboBox2.SelectedItem.ToString)
+            ' The text of ComboBox2, which a continued proposal sets to its saved area, empty ones
+            ' included.
+            habdlArray.Add(ComboBox2.Text)
 
 
             ' The query uses a positional OLE DB placeholder. habdlArray supplies the values in
