@@ -34,15 +34,15 @@ Partial Public Class E203
 
     Public Shared employee As New EmployeeData
 
-    Private Sub Form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub E203_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
 
     End Sub
 
     ''' <summary>
-    ''' In this form employeeId is set only by getEmployeeData. Closes from Form1_Load during login
+    ''' In this form employeeId is set only by getEmployeeData. Closes from E203_Load during login
     ''' or registration therefore skip the confirmation, and answering No keeps the window open.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+    Private Sub E203_FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         If (employeeId.Length <> 0) Then
             Dim msg As DialogResult = MessageBox.Show("e-提案書を終了します。よろしいですか？", "e-提案書", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If (msg = DialogResult.No) Then
@@ -54,7 +54,7 @@ Partial Public Class E203
     End Sub
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub E203_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Becomes True only when the employee table has at least one row. A failed connection or
         ' query leads to the login path.
         Dim employeeFlg As Boolean = False
@@ -133,7 +133,7 @@ Partial Public Class E203
                 Dim dt As DataTable = New DataTable()
                 dt = AccessDB.GetDataset(sqlSelect)
                 If (dt IsNot Nothing) Then
-                    ' Setting employeeId here turns on the exit confirmation in Form1_FormClosing.
+                    ' Setting employeeId here turns on the exit confirmation in E203_FormClosing.
                     employeeId = dt.Rows(0)("pk")
 
                     Me.TextBox8.Text = dt.Rows(0)("ID")

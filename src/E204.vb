@@ -16,12 +16,12 @@ Public Class E204
     ''' </summary>
     Public Shared projectData As New ProjectData
 
-    Private Sub Form1_Click(sender As Object, e As EventArgs) Handles MyBase.Click
+    Private Sub E204_Click(sender As Object, e As EventArgs) Handles MyBase.Click
 
     End Sub
 
     '閉じるボタンを押された際の処理
-    Private Sub Form1_FormClosing(sender As Object, e As CancelEventArgs) Handles MyBase.FormClosing
+    Private Sub E204_FormClosing(sender As Object, e As CancelEventArgs) Handles MyBase.FormClosing
         ' Moving focus to the save button ends any grid cell edit still in progress, so the value
         ' is committed before the save below reads the grids.
         Button1.Focus()
@@ -60,7 +60,7 @@ Public Class E204
     End Sub
 
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub E204_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '新規の場合
         If (isNew) Then
             '削除ボタン非表示

@@ -4,7 +4,7 @@ Partial Public Class E206
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub E206_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Client and project come from E204.projectData on both paths, before any database access.
         TextBox74.Text = E204.projectData.clientName

@@ -9,7 +9,7 @@ Partial Public Class E206
     ''' Runs on every close. Yes saves, No closes without saving, Cancel keeps the window open. A
     ''' failed save keeps the window open too, so the edits are not lost.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+    Private Sub E206_FormClosing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
         '「保存する」ボタンを押して保存後にタブを閉じた場合に一応保存する
         Me.Button1.Focus()
         ' Any answer other than No or Cancel, which here means Yes, goes on to save.

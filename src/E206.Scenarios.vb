@@ -819,7 +819,7 @@ Partial Public Class E206
         End If
     End Sub
 
-    '次へ：次のタブへ進む。最後のタブでは「保存」として画面を閉じ、Form1_FormClosing で保存する
+    '次へ：次のタブへ進む。最後のタブでは「保存」として画面を閉じ、E206_FormClosing で保存する
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Me.TabControl1.SelectedIndex < Me.TabControl1.TabCount - 1 Then
             Me.TabControl1.SelectedIndex += 1

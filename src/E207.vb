@@ -8,7 +8,7 @@ Imports WindowsApplication1.AccessDB
 ''' </summary>
 Public Class E207
 
-    Private Sub Form13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub E207_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         DataGridView1.Columns(0).HeaderText = E206.selectedScenarios(0)
 
