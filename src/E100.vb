@@ -4,7 +4,6 @@ Public Class E100
         ' 起動時処理
 
         ' スプラッシュ画像読込
-        Dim splushImg As String = StaticProperties.splushImgPath
-        PictureBox1.ImageLocation = splushImg
+        PictureBox1.ImageLocation = StaticProperties.splashImgPath
     End Sub
 End Class

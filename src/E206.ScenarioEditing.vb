@@ -862,7 +862,7 @@ Partial Public Class E206
 
         ' Staff contact fields are read from E203.employee as it is at call time. A later change
         ' there does not show until setItems runs again.
-        TextBox127.Text = E203.employee.campanyName
+        TextBox127.Text = E203.employee.companyName
         TextBox128.Text = E203.employee.branchName
         TextBox129.Text = E203.employee.name
         TextBox130.Text = E203.employee.zipCode

@@ -33,13 +33,13 @@ Public Class EmployeeData
         End Set
     End Property
     '会社名
-    Private _campanyName As String
-    Public Property campanyName() As String
+    Private _companyName As String
+    Public Property companyName() As String
         Get
-            Return _campanyName
+            Return _companyName
         End Get
         Set(ByVal Value As String)
-            _campanyName = value
+            _companyName = value
         End Set
     End Property
     '支店名
@@ -149,7 +149,7 @@ Public Class EmployeeData
         pk = row("pk")
         id = row("ID")
         name = row("氏名")
-        campanyName = row("会社名")
+        companyName = row("会社名")
         branchName = row("支店名")
         password = row("パスワード")
         zipCode = row("郵便番号")

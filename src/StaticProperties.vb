@@ -9,7 +9,7 @@ Public Class StaticProperties
     'データベース
     Public Shared connectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Path.Combine(appDir, "eteian.db")
     'スプラッシュ画像
-    Public Shared splushImgPath As String = Path.Combine(appDir, "img", "splash.png")
+    Public Shared splashImgPath As String = Path.Combine(appDir, "img", "splash.png")
     '商品画像の保存先（カレントディレクトリからの相対パス）
     Public Shared imgDirPath As String = "\img\"
     '営業報告書テンプレートのフォルダ

@@ -8,7 +8,7 @@ Public Class StartTests
         Dim splashShown As Boolean = False
         Ui.Expect(Of E201)(Sub(d)
                                Dim splash As E100 = Application.OpenForms.OfType(Of E100)().FirstOrDefault()
-                               splashShown = splash IsNot Nothing AndAlso splash.PictureBox1.ImageLocation = StaticProperties.splushImgPath
+                               splashShown = splash IsNot Nothing AndAlso splash.PictureBox1.ImageLocation = StaticProperties.splashImgPath
                                d.TextBox1.Text = "sato"
                                d.TextBox2.Text = "pw1"
                                Ui.Click(d.Button1)
@@ -44,7 +44,7 @@ Public Class StartTests
         Same("suzuki@example.jp", main.TextBox25.Text, "profile email")
         Same(3, main.ComboBox5.SelectedIndex, "secret question")
         Same(E203.employeeId, Scalar("SELECT pk FROM employee WHERE ID = 'suzuki' AND パスワード = 'secret' AND 作成日 IS NOT NULL"), "the registered row is the signed-in employee")
-        Same("東和商事", E203.employee.campanyName, "shared employee data")
+        Same("東和商事", E203.employee.companyName, "shared employee data")
     End Sub
 
     Public Shared Sub NotAgreeingOrCancellingEndsTheFirstRun()
