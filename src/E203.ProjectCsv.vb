@@ -10,16 +10,16 @@ Partial Class E203
 
         If DataGridView1.SelectedRows.Count() <> 0 Then
 
-            Dim dialog5 As New SaveFileDialog
-            dialog5.FileName = "案件一覧" + DateTime.Now.ToString("yyyyMMdd") + ".csv"
-            dialog5.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-            dialog5.Filter = "csvファイル(*.csv)|*.csv"
-            dialog5.Title = "名前を付けて保存"
+            Dim dialog As New SaveFileDialog
+            dialog.FileName = "案件一覧" + DateTime.Now.ToString("yyyyMMdd") + ".csv"
+            dialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+            dialog.Filter = "csvファイル(*.csv)|*.csv"
+            dialog.Title = "名前を付けて保存"
 
-            If dialog5.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 'Streamの準備
-                Dim sw As New StreamWriter(dialog5.FileName, False, Encoding.Default)
+                Dim sw As New StreamWriter(dialog.FileName, False, Encoding.Default)
                 ' The header must list the same columns, in the same order, as the row built
                 ' below. It has 15 progress steps of four fields each, and シナリオ1–20 fill 問題点,
                 ' 導入メリット, ニーズ and サポート 1–5 in turn. The writer above overwrites any existing file
@@ -29,7 +29,7 @@ Partial Class E203
 
                 ' Maps each project pk, as a string, to that project's progress fields already
                 ' joined. Each field ends with a comma, so the block fits between 担当者名 and 提案日.
-                Dim hashtable2 As New Hashtable
+                Dim progressBlocks As New Hashtable
                 ' 商談がない回は空欄4項目で埋める（15回に満たない案件、商談のない案件）
                 Dim emptySteps = Function(n As Integer) String.Concat(Enumerable.Repeat(""""","""","""","""",", Math.Max(n, 0)))
 
@@ -54,58 +54,58 @@ Partial Class E203
                     select_sql = select_sql.Substring(0, select_sql.Length - 1) + ") ORDER By 案件pk, pk"
 
                     Try
-                        Dim dt2 As New DataTable
-                        dt2 = AccessDB.GetDataset(select_sql, params)
-                        If Not dt2 Is Nothing Then
-                            If dt2.Rows.Count <> 0 Then
+                        Dim meetings As New DataTable
+                        meetings = AccessDB.GetDataset(select_sql, params)
+                        If Not meetings Is Nothing Then
+                            If meetings.Rows.Count <> 0 Then
                                 Dim pk As String = ""
-                                Dim result2 As String = ""
+                                Dim progressBlock As String = ""
                                 Dim steps As Integer = 0
-                                quoteValues(dt2)
-                                For i = 0 To dt2.Rows.Count - 1
+                                quoteValues(meetings)
+                                For i = 0 To meetings.Rows.Count - 1
 
                                     ' Group break: when the pk changes, the finished block for the
                                     ' previous project is stored, filled up to 15 steps, and a new
                                     ' one starts.
                                     If i <> 0 Then
-                                        If pk <> dt2.Rows(i).Item("案件pk").ToString Then
-                                            hashtable2.Add(pk, result2 & emptySteps(15 - steps))
-                                            result2 = ""
+                                        If pk <> meetings.Rows(i).Item("案件pk").ToString Then
+                                            progressBlocks.Add(pk, progressBlock & emptySteps(15 - steps))
+                                            progressBlock = ""
                                             steps = 0
                                         End If
                                     End If
 
-                                    pk = dt2.Rows(i).Item("案件pk").ToString
+                                    pk = meetings.Rows(i).Item("案件pk").ToString
                                     ' ヘッダーは15回分なので16回目以降は出力しない
                                     steps += 1
                                     If steps > 15 Then Continue For
                                     ' Each step adds date, proposal flag and content, and the
                                     ' Select below adds the progress label, giving four fields per
                                     ' step.
-                                    result2 += """" & dt2.Rows(i).Item("日付") & """," & """" & dt2.Rows(i).Item("提案") & """," & """" & dt2.Rows(i).Item("内容") & ""","
-                                    Select Case dt2.Rows(i).Item("進捗度")
+                                    progressBlock += """" & meetings.Rows(i).Item("日付") & """," & """" & meetings.Rows(i).Item("提案") & """," & """" & meetings.Rows(i).Item("内容") & ""","
+                                    Select Case meetings.Rows(i).Item("進捗度")
                                         ' Code 0 writes an empty but still quoted field, so the
                                         ' step keeps its four columns.
                                         Case "0"
-                                            result2 += """"","
+                                            progressBlock += """"","
                                         Case "1"
-                                            result2 += """情報収集"","
+                                            progressBlock += """情報収集"","
                                         Case "2"
-                                            result2 += """課題確認"","
+                                            progressBlock += """課題確認"","
                                         Case "3"
-                                            result2 += """概要提案"","
+                                            progressBlock += """概要提案"","
                                         Case "4"
-                                            result2 += """見積提案"","
+                                            progressBlock += """見積提案"","
                                         Case "5"
-                                            result2 += """条件折衝"","
+                                            progressBlock += """条件折衝"","
                                         Case "6"
-                                            result2 += """条件確定"","
+                                            progressBlock += """条件確定"","
                                     End Select
 
                                 Next
                                 ' Stores the last project's block, which the group break inside
                                 ' the loop never reaches.
-                                hashtable2.Add(pk, result2 & emptySteps(15 - steps))
+                                progressBlocks.Add(pk, progressBlock & emptySteps(15 - steps))
                             End If
 
                         End If
@@ -148,7 +148,7 @@ Partial Class E203
                                 For i = 0 To dt.Rows.Count - 1
                                     ' The progress block for this pk is spliced in after 担当者名. Its
                                     ' own trailing comma separates it from 提案日.
-                                    sw.WriteLine("""" & dt.Rows(i).Item("会社名") & """,""" & dt.Rows(i).Item("業種") & """,""" & dt.Rows(i).Item("案件名") & """,""" & dt.Rows(i).Item("事業所名") & """,""" & dt.Rows(i).Item("特記事項") & """,""" & dt.Rows(i).Item("受注確率") & """,""" & dt.Rows(i).Item("受注商品") & """,""" & dt.Rows(i).Item("受注金額") & """,""" & dt.Rows(i).Item("見積金額") & """,""" & dt.Rows(i).Item("受注予定月") & """,""" & dt.Rows(i).Item("進捗課題") & """,""" & dt.Rows(i).Item("担当者名") & """," & If(hashtable2.Item(dt.Rows(i).Item("pk").ToString), emptySteps(15)) & """" & dt.Rows(i).Item("提案日") & """,""" & dt.Rows(i).Item("提案領域") & """,""" & dt.Rows(i).Item("メモ") & """,""" & dt.Rows(i).Item("顧客タイプ1") & """,""" & dt.Rows(i).Item("顧客タイプ2") & """,""" & dt.Rows(i).Item("顧客タイプ3") & """,""" & dt.Rows(i).Item("顧客タイプ4") & """,""" & dt.Rows(i).Item("顧客タイプ5") & """,""" & dt.Rows(i).Item("顧客タイプ6") & """,""" & dt.Rows(i).Item("はじめに") & """,""" & dt.Rows(i).Item("シナリオ1") & """,""" & dt.Rows(i).Item("シナリオ2") & """,""" & dt.Rows(i).Item("シナリオ3") & """,""" & dt.Rows(i).Item("シナリオ4") & """,""" & dt.Rows(i).Item("シナリオ5") & """,""" & dt.Rows(i).Item("シナリオ6") & """,""" & dt.Rows(i).Item("シナリオ7") & """,""" & dt.Rows(i).Item("シナリオ8") & """,""" & dt.Rows(i).Item("シナリオ9") & """,""" & dt.Rows(i).Item("シナリオ10") & """,""" & dt.Rows(i).Item("シナリオ11") & """,""" & dt.Rows(i).Item("シナリオ12") & """,""" & dt.Rows(i).Item("シナリオ13") & """,""" & dt.Rows(i).Item("シナリオ14") & """,""" & dt.Rows(i).Item("シナリオ15") & """,""" & dt.Rows(i).Item("シナリオ16") & """,""" & dt.Rows(i).Item("シナリオ17") & """,""" & dt.Rows(i).Item("シナリオ18") & """,""" & dt.Rows(i).Item("シナリオ19") & """,""" & dt.Rows(i).Item("シナリオ20") & """")
+                                    sw.WriteLine("""" & dt.Rows(i).Item("会社名") & """,""" & dt.Rows(i).Item("業種") & """,""" & dt.Rows(i).Item("案件名") & """,""" & dt.Rows(i).Item("事業所名") & """,""" & dt.Rows(i).Item("特記事項") & """,""" & dt.Rows(i).Item("受注確率") & """,""" & dt.Rows(i).Item("受注商品") & """,""" & dt.Rows(i).Item("受注金額") & """,""" & dt.Rows(i).Item("見積金額") & """,""" & dt.Rows(i).Item("受注予定月") & """,""" & dt.Rows(i).Item("進捗課題") & """,""" & dt.Rows(i).Item("担当者名") & """," & If(progressBlocks.Item(dt.Rows(i).Item("pk").ToString), emptySteps(15)) & """" & dt.Rows(i).Item("提案日") & """,""" & dt.Rows(i).Item("提案領域") & """,""" & dt.Rows(i).Item("メモ") & """,""" & dt.Rows(i).Item("顧客タイプ1") & """,""" & dt.Rows(i).Item("顧客タイプ2") & """,""" & dt.Rows(i).Item("顧客タイプ3") & """,""" & dt.Rows(i).Item("顧客タイプ4") & """,""" & dt.Rows(i).Item("顧客タイプ5") & """,""" & dt.Rows(i).Item("顧客タイプ6") & """,""" & dt.Rows(i).Item("はじめに") & """,""" & dt.Rows(i).Item("シナリオ1") & """,""" & dt.Rows(i).Item("シナリオ2") & """,""" & dt.Rows(i).Item("シナリオ3") & """,""" & dt.Rows(i).Item("シナリオ4") & """,""" & dt.Rows(i).Item("シナリオ5") & """,""" & dt.Rows(i).Item("シナリオ6") & """,""" & dt.Rows(i).Item("シナリオ7") & """,""" & dt.Rows(i).Item("シナリオ8") & """,""" & dt.Rows(i).Item("シナリオ9") & """,""" & dt.Rows(i).Item("シナリオ10") & """,""" & dt.Rows(i).Item("シナリオ11") & """,""" & dt.Rows(i).Item("シナリオ12") & """,""" & dt.Rows(i).Item("シナリオ13") & """,""" & dt.Rows(i).Item("シナリオ14") & """,""" & dt.Rows(i).Item("シナリオ15") & """,""" & dt.Rows(i).Item("シナリオ16") & """,""" & dt.Rows(i).Item("シナリオ17") & """,""" & dt.Rows(i).Item("シナリオ18") & """,""" & dt.Rows(i).Item("シナリオ19") & """,""" & dt.Rows(i).Item("シナリオ20") & """")
                                 Next
                             End If
                         End If

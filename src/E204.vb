@@ -672,10 +672,10 @@ Public Class E204
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim sub205 As New E205
+        Dim form205 As New E205
         ' The selection dialog writes the chosen customer into the shared projectData, and the
         ' boxes are refreshed from it only when the dialog returns OK.
-        Dim dr As DialogResult = sub205.ShowDialog(Me)
+        Dim dr As DialogResult = form205.ShowDialog(Me)
         'ボタンがOKの時のみ
         If dr = DialogResult.OK Then
             ' 選択した顧客情報が表示されるようにする(画面表示値)
@@ -688,11 +688,11 @@ Public Class E204
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         '選択数が1件の場合のみ
         If (DataGridView2.SelectedRows.Count = 1) Then
-            Dim pageSalary As New E206
+            Dim form206 As New E206
             ' openCase selects the E206 mode: 0 is 新規提案, 1 is 提案継続 and 2 is やり直し.
-            pageSalary.openCase = 2 'やりなおし
-            pageSalary.proposalPk = DataGridView2.SelectedRows(0).Cells("proposalPk").Value
-            pageSalary.ShowDialog(Me)
+            form206.openCase = 2 'やりなおし
+            form206.proposalPk = DataGridView2.SelectedRows(0).Cells("proposalPk").Value
+            form206.ShowDialog(Me)
             '提案履歴リスト出力
             getProposal()
         Else
@@ -769,9 +769,9 @@ Public Class E204
         If (isNew AndAlso (Not isSaved)) Then
             Dim dlgResult As DialogResult = MessageBox.Show("新規提案の前に案件を保存してください。", "e-提案書", MessageBoxButtons.OK, MessageBoxIcon.Question)
         Else
-            Dim pageSalary As New E206
-            pageSalary.openCase = 0 '新規提案
-            pageSalary.ShowDialog(Me)
+            Dim form206 As New E206
+            form206.openCase = 0 '新規提案
+            form206.ShowDialog(Me)
             '提案履歴リスト出力
             getProposal()
         End If
@@ -780,10 +780,10 @@ Public Class E204
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         '選択数が1件の場合のみ
         If (DataGridView2.SelectedRows.Count = 1) Then
-            Dim pageSalary As New E206
-            pageSalary.openCase = 1 '提案継続
-            pageSalary.proposalPk = DataGridView2.SelectedRows(0).Cells("proposalPk").Value
-            pageSalary.ShowDialog(Me)
+            Dim form206 As New E206
+            form206.openCase = 1 '提案継続
+            form206.proposalPk = DataGridView2.SelectedRows(0).Cells("proposalPk").Value
+            form206.ShowDialog(Me)
             '提案履歴リスト出力
             getProposal()
         Else

@@ -17,13 +17,13 @@ Partial Public Class E206
             Dim sql As String
             sql = "SELECT 大タイプ, 領域, タイプ, 提案領域 FROM client_type "
 
-            Dim habdlArray As ArrayList = New ArrayList
+            Dim params As ArrayList = New ArrayList
             ' The text of ComboBox2, which a continued proposal sets to its saved area, empty ones
             ' included.
-            habdlArray.Add(ComboBox2.Text)
+            params.Add(ComboBox2.Text)
 
 
-            ' The query uses a positional OLE DB placeholder. habdlArray supplies the values in
+            ' The query uses a positional OLE DB placeholder. params supplies the values in
             ' the same order as the ? marks.
             sql = sql & "WHERE 提案領域 = ? "
 
@@ -32,64 +32,64 @@ Partial Public Class E206
             sql = sql & "ORDER BY pk ASC"
 
             Try
-                Dim UData As DataTable = New DataTable
-                UData = AccessDB.GetDataset(sql, habdlArray)
+                Dim clientTypes As DataTable = New DataTable
+                clientTypes = AccessDB.GetDataset(sql, params)
 
                 ' With a null table or no rows, nothing is changed, so the labels from the
                 ' previous proposal area stay on screen.
-                If UData Is Nothing Then
+                If clientTypes Is Nothing Then
                  
-                ElseIf UData.Rows.Count = 0 Then
+                ElseIf clientTypes.Rows.Count = 0 Then
 
                 Else
                     ' Rows map onto the controls by position: each group of three rows is one 領域
                     ' with three タイプ. Row 0, 3, 6, 9, 12 and 15 also set the GroupBox caption.
                     ' Rows past 17 are ignored. With fewer rows, the remaining captions and
                     ' buttons keep the text from the last selection.
-                    For i As Integer = 0 To UData.Rows.Count - 1 Step 1
+                    For i As Integer = 0 To clientTypes.Rows.Count - 1 Step 1
                         Select Case i
                             Case 0
-                                GroupBox51.Text = "■" & UData.Rows(i).Item("領域")
-                                RadioButton1.Text = UData.Rows(i).Item("タイプ")
+                                GroupBox51.Text = "■" & clientTypes.Rows(i).Item("領域")
+                                RadioButton1.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 1
-                                RadioButton2.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton2.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 2
-                                RadioButton3.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton3.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 3
-                                GroupBox52.Text = "■" & UData.Rows(i).Item("領域")
-                                RadioButton4.Text = UData.Rows(i).Item("タイプ")
+                                GroupBox52.Text = "■" & clientTypes.Rows(i).Item("領域")
+                                RadioButton4.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 4
-                                RadioButton5.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton5.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 5
-                                RadioButton6.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton6.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 6
-                                GroupBox53.Text = "■" & UData.Rows(i).Item("領域")
-                                RadioButton7.Text = UData.Rows(i).Item("タイプ")
+                                GroupBox53.Text = "■" & clientTypes.Rows(i).Item("領域")
+                                RadioButton7.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 7
-                                RadioButton8.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton8.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 8
-                                RadioButton9.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton9.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 9
-                                GroupBox54.Text = "■" & UData.Rows(i).Item("領域")
-                                RadioButton10.Text = UData.Rows(i).Item("タイプ")
+                                GroupBox54.Text = "■" & clientTypes.Rows(i).Item("領域")
+                                RadioButton10.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 10
-                                RadioButton11.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton11.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 11
-                                RadioButton12.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton12.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 12
-                                GroupBox55.Text = "■" & UData.Rows(i).Item("領域")
-                                RadioButton13.Text = UData.Rows(i).Item("タイプ")
+                                GroupBox55.Text = "■" & clientTypes.Rows(i).Item("領域")
+                                RadioButton13.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 13
-                                RadioButton14.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton14.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 14
-                                RadioButton15.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton15.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 15
-                                GroupBox56.Text = "■" & UData.Rows(i).Item("領域")
-                                RadioButton16.Text = UData.Rows(i).Item("タイプ")
+                                GroupBox56.Text = "■" & clientTypes.Rows(i).Item("領域")
+                                RadioButton16.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 16
-                                RadioButton17.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton17.Text = clientTypes.Rows(i).Item("タイプ")
                             Case 17
-                                RadioButton18.Text = UData.Rows(i).Item("タイプ")
+                                RadioButton18.Text = clientTypes.Rows(i).Item("タイプ")
 
                         End Select
                     Next

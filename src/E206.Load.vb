@@ -150,28 +150,28 @@ Partial Public Class E206
                 MsgBox("DBの接続が失敗しました")
             Else
 
-                Dim query1 As String = ""
-                Dim values1 As ArrayList = New ArrayList
+                Dim typeQuery As String = ""
+                Dim typeValues As ArrayList = New ArrayList
 
-                query1 = "SELECT タイプ FROM client_type WHERE 提案領域 = ? AND タイプ IN ( "
-                ' OleDb placeholders are positional. values1 must hold 提案領域 first, then the types
+                typeQuery = "SELECT タイプ FROM client_type WHERE 提案領域 = ? AND タイプ IN ( "
+                ' OleDb placeholders are positional. typeValues must hold 提案領域 first, then the types
                 ' in the same order as the ? markers added in the loop.
-                values1.Add(ComboBox2.Text)
+                typeValues.Add(ComboBox2.Text)
 
                 For Each clientType As String In clientTypeNo
 
-                    query1 &= "?,"
-                    values1.Add(clientType)
+                    typeQuery &= "?,"
+                    typeValues.Add(clientType)
 
                 Next
                 ' Drops the trailing comma. With two types, "IN ( ?,?," becomes "IN ( ?,?" before
                 ' the closing bracket is added.
-                query1 = query1.Substring(0, query1.Length - 1)
-                query1 &= ")"
+                typeQuery = typeQuery.Substring(0, typeQuery.Length - 1)
+                typeQuery &= ")"
 
                 Try
                     Dim dt As DataTable = New DataTable
-                    dt = AccessDB.GetDataset(query1, values1)
+                    dt = AccessDB.GetDataset(typeQuery, typeValues)
                     Dim count As Integer
                     Dim rowCount As Integer
                     If dt IsNot Nothing AndAlso dt.Rows.Count <> 0 Then
@@ -179,45 +179,45 @@ Partial Public Class E206
                         rowCount = dt.Rows.Count - 1
                         For count = 0 To rowCount Step 1
 
-                            Dim typeBool = dt.Rows(count)("タイプ")
+                            Dim typeName = dt.Rows(count)("タイプ")
 
                             ' For each row, only the first button whose text equals the stored
                             ' type is checked. A type that matches no button text is ignored.
-                            If typeBool = RadioButton1.Text Then
+                            If typeName = RadioButton1.Text Then
                                 RadioButton1.Checked = True
-                            ElseIf typeBool = RadioButton2.Text Then
+                            ElseIf typeName = RadioButton2.Text Then
                                 RadioButton2.Checked = True
-                            ElseIf typeBool = RadioButton3.Text Then
+                            ElseIf typeName = RadioButton3.Text Then
                                 RadioButton3.Checked = True
-                            ElseIf typeBool = RadioButton4.Text Then
+                            ElseIf typeName = RadioButton4.Text Then
                                 RadioButton4.Checked = True
-                            ElseIf typeBool = RadioButton5.Text Then
+                            ElseIf typeName = RadioButton5.Text Then
                                 RadioButton5.Checked = True
-                            ElseIf typeBool = RadioButton6.Text Then
+                            ElseIf typeName = RadioButton6.Text Then
                                 RadioButton6.Checked = True
-                            ElseIf typeBool = RadioButton7.Text Then
+                            ElseIf typeName = RadioButton7.Text Then
                                 RadioButton7.Checked = True
-                            ElseIf typeBool = RadioButton8.Text Then
+                            ElseIf typeName = RadioButton8.Text Then
                                 RadioButton8.Checked = True
-                            ElseIf typeBool = RadioButton9.Text Then
+                            ElseIf typeName = RadioButton9.Text Then
                                 RadioButton9.Checked = True
-                            ElseIf typeBool = RadioButton10.Text Then
+                            ElseIf typeName = RadioButton10.Text Then
                                 RadioButton10.Checked = True
-                            ElseIf typeBool = RadioButton11.Text Then
+                            ElseIf typeName = RadioButton11.Text Then
                                 RadioButton11.Checked = True
-                            ElseIf typeBool = RadioButton12.Text Then
+                            ElseIf typeName = RadioButton12.Text Then
                                 RadioButton12.Checked = True
-                            ElseIf typeBool = RadioButton13.Text Then
+                            ElseIf typeName = RadioButton13.Text Then
                                 RadioButton13.Checked = True
-                            ElseIf typeBool = RadioButton14.Text Then
+                            ElseIf typeName = RadioButton14.Text Then
                                 RadioButton14.Checked = True
-                            ElseIf typeBool = RadioButton15.Text Then
+                            ElseIf typeName = RadioButton15.Text Then
                                 RadioButton15.Checked = True
-                            ElseIf typeBool = RadioButton16.Text Then
+                            ElseIf typeName = RadioButton16.Text Then
                                 RadioButton16.Checked = True
-                            ElseIf typeBool = RadioButton17.Text Then
+                            ElseIf typeName = RadioButton17.Text Then
                                 RadioButton17.Checked = True
-                            ElseIf typeBool = RadioButton18.Text Then
+                            ElseIf typeName = RadioButton18.Text Then
                                 RadioButton18.Checked = True
                             End If
 
@@ -236,25 +236,25 @@ Partial Public Class E206
                 MsgBox("DBの接続が失敗しました")
             Else
 
-                Dim query2 As String = ""
-                Dim values2 As ArrayList = New ArrayList
+                Dim scenarioQuery As String = ""
+                Dim scenarioValues As ArrayList = New ArrayList
 
-                query2 = "SELECT pk, 文, 分野 FROM scenario WHERE pk IN ( "
+                scenarioQuery = "SELECT pk, 文, 分野 FROM scenario WHERE pk IN ( "
 
                 ' Values are bound in slot order. A pk repeated in several slots returns only one
                 ' scenario row.
                 For Each scenario As String In scenarioTemp
 
-                    query2 &= "?,"
-                    values2.Add(scenario)
+                    scenarioQuery &= "?,"
+                    scenarioValues.Add(scenario)
 
                 Next
-                query2 = query2.Substring(0, query2.Length - 1)
-                query2 &= ")"
+                scenarioQuery = scenarioQuery.Substring(0, scenarioQuery.Length - 1)
+                scenarioQuery &= ")"
 
                 Try
                     Dim dt As DataTable = New DataTable
-                    dt = AccessDB.GetDataset(query2, values2)
+                    dt = AccessDB.GetDataset(scenarioQuery, scenarioValues)
                     Dim count As Integer
                     Dim rowCount As Integer
 
@@ -322,24 +322,24 @@ Partial Public Class E206
                 MsgBox("DBの接続が失敗しました")
             Else
 
-                Dim query3 As String = ""
-                Dim values3 As ArrayList = New ArrayList
+                Dim productQuery As String = ""
+                Dim productValues As ArrayList = New ArrayList
 
-                query3 = "SELECT  pk, 商品名, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3 FROM product WHERE pk IN ( "
+                productQuery = "SELECT  pk, 商品名, 画像, 画像名称, キャッチフレーズ1, キャッチフレーズ2, キャッチフレーズ3 FROM product WHERE pk IN ( "
 
 
                 For Each product As String In productTemp
 
-                    query3 &= "?,"
-                    values3.Add(product)
+                    productQuery &= "?,"
+                    productValues.Add(product)
 
                 Next
-                query3 = query3.Substring(0, query3.Length - 1)
-                query3 &= ")"
+                productQuery = productQuery.Substring(0, productQuery.Length - 1)
+                productQuery &= ")"
 
                 Try
                     Dim dt As DataTable = New DataTable
-                    dt = AccessDB.GetDataset(query3, values3)
+                    dt = AccessDB.GetDataset(productQuery, productValues)
                     Dim count As Integer
                     Dim rowCount As Integer
 
