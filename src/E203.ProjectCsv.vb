@@ -54,8 +54,7 @@ Partial Class E203
                     select_sql = select_sql.Substring(0, select_sql.Length - 1) + ") ORDER By 案件pk, pk"
 
                     Try
-                        Dim meetings As New DataTable
-                        meetings = AccessDB.GetDataset(select_sql, params)
+                        Dim meetings As DataTable = AccessDB.GetDataset(select_sql, params)
                         If Not meetings Is Nothing Then
                             If meetings.Rows.Count <> 0 Then
                                 Dim pk As String = ""
@@ -140,8 +139,7 @@ Partial Class E203
                     select_sql = select_sql.Substring(0, select_sql.Length - 1) + ")"
 
                     Try
-                        Dim dt As New DataTable
-                        dt = AccessDB.GetDataset(select_sql, params)
+                        Dim dt As DataTable = AccessDB.GetDataset(select_sql, params)
                         If Not dt Is Nothing Then
                             If dt.Rows.Count <> 0 Then
                                 quoteValues(dt)

@@ -64,8 +64,7 @@ Partial Public Class E203
         Else
             Dim sqlSelect As String = "SELECT pk FROM employee  "
             Try
-                Dim dt As DataTable = New DataTable()
-                dt = AccessDB.GetDataset(sqlSelect)
+                Dim dt As DataTable = AccessDB.GetDataset(sqlSelect)
                 If (dt IsNot Nothing AndAlso dt.Rows.Count <> 0) Then
                     employeeFlg = True
                 End If
@@ -130,8 +129,7 @@ Partial Public Class E203
             Dim sqlSelect As String = "SELECT * FROM employee"
 
             Try
-                Dim dt As DataTable = New DataTable()
-                dt = AccessDB.GetDataset(sqlSelect)
+                Dim dt As DataTable = AccessDB.GetDataset(sqlSelect)
                 If (dt IsNot Nothing) Then
                     ' Setting employeeId here turns on the exit confirmation in E203_FormClosing.
                     employeeId = dt.Rows(0)("pk")
@@ -385,8 +383,7 @@ Partial Public Class E203
 
 
             Try
-                Dim dt As DataTable = New DataTable()
-                dt = AccessDB.GetDataset(sqlSelect, paramList)
+                Dim dt As DataTable = AccessDB.GetDataset(sqlSelect, paramList)
                 If (dt IsNot Nothing) Then
                     If (dt.Rows.Count <> 0) Then
                         ' The grid is cleared only after a non-empty result arrives. Rows are

@@ -122,7 +122,7 @@ Public Class E204
                     Else
                         'データが取得できた場合の処理
                         ' 商談履歴一覧に追加
-                        For i As Integer = CInt(0) To ret.Rows.Count - 1
+                        For i As Integer = 0 To ret.Rows.Count - 1
                             DataGridView1.Rows.Add()
                             DataGridView1.Rows(i).Cells(0).Value = ret.Rows(i)("回数")
                             DataGridView1.Rows(i).Cells(1).Value = ret.Rows(i)("日付")
@@ -195,7 +195,7 @@ Public Class E204
             Else
                 'データが取得できた場合の処理
                 ' 提案履歴一覧に追加
-                For i As Integer = CInt(0) To ret.Rows.Count - 1
+                For i As Integer = 0 To ret.Rows.Count - 1
                     DataGridView2.Rows.Add()
                     DataGridView2.Rows(i).Cells(0).Value = ret.Rows(i)("提案日")
                     If ret.Rows(i)("確定") = "True" Then
@@ -314,25 +314,25 @@ Public Class E204
                 End If
                 args.Add(TextBox26.Text)
                 args.Add(TextBox27.Text)
-                Dim tmp As String
-                tmp = TextBox28.Text.Trim
+                Dim salesAmount As String
+                salesAmount = TextBox28.Text.Trim
                 ' Only one leading "\" is removed. For example, "\1500" becomes "1500", and
                 ' Substring(1, 4) takes everything after the first character.
-                If (tmp.StartsWith("\")) Then
-                    args.Add(tmp.Substring(1, tmp.Length - 1))
-                ElseIf (tmp = "") Then
+                If (salesAmount.StartsWith("\")) Then
+                    args.Add(salesAmount.Substring(1, salesAmount.Length - 1))
+                ElseIf (salesAmount = "") Then
                     args.Add(0)
                 Else
-                    args.Add(tmp)
+                    args.Add(salesAmount)
                 End If
-                Dim tmpMin As String
-                tmpMin = TextBox29.Text.Trim
-                If (tmpMin.StartsWith("\")) Then
-                    args.Add(tmpMin.Substring(1, tmpMin.Length - 1))
-                ElseIf (tmpMin = "") Then
+                Dim quoteAmount As String
+                quoteAmount = TextBox29.Text.Trim
+                If (quoteAmount.StartsWith("\")) Then
+                    args.Add(quoteAmount.Substring(1, quoteAmount.Length - 1))
+                ElseIf (quoteAmount = "") Then
                     args.Add(0)
                 Else
-                    args.Add(tmpMin)
+                    args.Add(quoteAmount)
                 End If
                 args.Add(projectData.progress)
                 args.Add(TextBox30.Text)
@@ -402,7 +402,7 @@ Public Class E204
             '（新規の場合）
             ' 案件の登録に失敗した場合は商談を登録しない（他の案件に付けないため）
             If (result) Then
-                For i As Integer = 0 To CInt(DataGridView1.Rows.Count - 1)
+                For i As Integer = 0 To DataGridView1.Rows.Count - 1
 
                     '事前チェック
                     If Not AccessDB.Connect() Then
@@ -498,7 +498,7 @@ Public Class E204
             End If
         Else
             '（新規の場合以外は更新処理の対象になる）
-            For i As Integer = 0 To CInt(DataGridView1.Rows.Count - 1)
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
 
                 '事前チェック
                 If Not AccessDB.Connect() Then
@@ -554,7 +554,7 @@ Public Class E204
             '更新処理
             '========
             '更新時の更新処理（提案履歴)
-            For i As Integer = 0 To CInt(DataGridView2.Rows.Count - 1)
+            For i As Integer = 0 To DataGridView2.Rows.Count - 1
 
                 '事前チェック
                 If Not AccessDB.Connect() Then
@@ -714,7 +714,7 @@ Public Class E204
 
             Dim proposalPks As ArrayList
             proposalPks = New ArrayList
-            For i As Integer = 0 To CInt(DataGridView2.SelectedRows.Count - 1)
+            For i As Integer = 0 To DataGridView2.SelectedRows.Count - 1
                 proposalPks.Add(DataGridView2.SelectedRows(i).Cells("proposalPk").Value)
             Next i
 

@@ -32,8 +32,7 @@ Partial Public Class E206
             sql = sql & "ORDER BY pk ASC"
 
             Try
-                Dim clientTypes As DataTable = New DataTable
-                clientTypes = AccessDB.GetDataset(sql, params)
+                Dim clientTypes As DataTable = AccessDB.GetDataset(sql, params)
 
                 ' With a null table or no rows, nothing is changed, so the labels from the
                 ' previous proposal area stay on screen.
@@ -147,9 +146,7 @@ Partial Public Class E206
         Dim pptPres As PowerPoint.Presentation
 
         Dim pptPath As String
-        Dim comboPowerpoint As String
-        comboPowerpoint = ComboBox3.Text
-        Select Case comboPowerpoint
+        Select Case ComboBox3.Text
             Case "ご相談書"
                 pptPath = StaticProperties.pptPath & "ご相談書.pptx"
                 ' The arguments are ReadOnly false, Untitled true and WithWindow true. Untitled

@@ -39,8 +39,7 @@ Partial Public Class E206
                 values.Add(proposalPk)
 
                 Try
-                    Dim dt As DataTable = New DataTable
-                    dt = AccessDB.GetDataset(query, values)
+                    Dim dt As DataTable = AccessDB.GetDataset(query, values)
                     Dim count As Integer
                     Dim rowCount As Integer
                     ' With no table or no rows, nothing is filled. The three lists stay empty for
@@ -170,8 +169,7 @@ Partial Public Class E206
                 typeQuery &= ")"
 
                 Try
-                    Dim dt As DataTable = New DataTable
-                    dt = AccessDB.GetDataset(typeQuery, typeValues)
+                    Dim dt As DataTable = AccessDB.GetDataset(typeQuery, typeValues)
                     Dim count As Integer
                     Dim rowCount As Integer
                     If dt IsNot Nothing AndAlso dt.Rows.Count <> 0 Then
@@ -253,8 +251,7 @@ Partial Public Class E206
                 scenarioQuery &= ")"
 
                 Try
-                    Dim dt As DataTable = New DataTable
-                    dt = AccessDB.GetDataset(scenarioQuery, scenarioValues)
+                    Dim dt As DataTable = AccessDB.GetDataset(scenarioQuery, scenarioValues)
                     Dim count As Integer
                     Dim rowCount As Integer
 
@@ -338,8 +335,7 @@ Partial Public Class E206
                 productQuery &= ")"
 
                 Try
-                    Dim dt As DataTable = New DataTable
-                    dt = AccessDB.GetDataset(productQuery, productValues)
+                    Dim dt As DataTable = AccessDB.GetDataset(productQuery, productValues)
                     Dim count As Integer
                     Dim rowCount As Integer
 

@@ -130,8 +130,7 @@ Partial Public Class E206
                 params.Add(ComboBox2.SelectedItem.ToString)
                 Try
                     'データセットに取得する
-                    Dim resultTable As DataTable = New DataTable()
-                    resultTable = AccessDB.GetDataset(sql, params)
+                    Dim resultTable As DataTable = AccessDB.GetDataset(sql, params)
 
                     'データセットからデータを展開する
                     If resultTable IsNot Nothing Then
@@ -266,8 +265,7 @@ Partial Public Class E206
 
                 Try
                     'データセットに取得する
-                    Dim resultTable As DataTable = New DataTable()
-                    resultTable = AccessDB.GetDataset(sql, params)
+                    Dim resultTable As DataTable = AccessDB.GetDataset(sql, params)
 
                     'データセットからデータを展開する
                     If resultTable IsNot Nothing Then
@@ -379,8 +377,7 @@ Partial Public Class E206
             params.Add(ComboBox2.SelectedItem.ToString)
             Try
                 'データセットに取得する
-                Dim resultTable As DataTable = New DataTable()
-                resultTable = AccessDB.GetDataset(sql, params)
+                Dim resultTable As DataTable = AccessDB.GetDataset(sql, params)
 
                 'データセットからデータを展開する
                 If resultTable IsNot Nothing Then
@@ -477,8 +474,7 @@ Partial Public Class E206
                 Next
                 Try
                     'データセットに取得する
-                    Dim resultTable As DataTable = New DataTable()
-                    resultTable = AccessDB.GetDataset(sql, params)
+                    Dim resultTable As DataTable = AccessDB.GetDataset(sql, params)
 
                     'データセットからデータを展開する
                     If resultTable IsNot Nothing Then
@@ -652,8 +648,7 @@ Partial Public Class E206
 
             Try
                 'データセットに取得する
-                Dim resultTable As DataTable = New DataTable()
-                resultTable = AccessDB.GetDataset(sql, params)
+                Dim resultTable As DataTable = AccessDB.GetDataset(sql, params)
 
                 'データセットからデータを展開する
                 If resultTable IsNot Nothing Then

@@ -32,8 +32,7 @@ Public Class E207
             params.Add(E206.selectedScenarios(3))
 
             Try
-                Dim table As New DataTable()
-                table = GetDataset(sql, params)
+                Dim table As DataTable = GetDataset(sql, params)
                 If table IsNot Nothing AndAlso table.Rows.Count <> 0 Then
                     For i As Integer = 0 To table.Rows.Count - 1 Step 1
                         ' Row i is the row just added only because the grid starts empty and
@@ -71,8 +70,7 @@ Public Class E207
             params.Add(E206.selectedScenarios(5))
 
             Try
-                Dim table As New DataTable()
-                table = GetDataset(sql, params)
+                Dim table As DataTable = GetDataset(sql, params)
                 If table IsNot Nothing AndAlso table.Rows.Count <> 0 Then
                     For i As Integer = 0 To table.Rows.Count - 1 Step 1
                         DataGridView1.Rows.Add()
