@@ -21,21 +21,20 @@ Public Class E101
         ' E103 must return Ignore for this dialog to stay open. Any other result, including
         ' closing E103, ends this dialog with Retry.
         If frm.ShowDialog(Me) <> System.Windows.Forms.DialogResult.Ignore Then
-            Me.DialogResult = vbRetry
+            Me.DialogResult = DialogResult.Retry
             Me.Close()
             Exit Sub
         End If
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Ignore means the user agreed. vbIgnore and vbRetry have the same numeric values as
-        ' DialogResult.Ignore and DialogResult.Retry.
-        Me.DialogResult = vbIgnore
+        ' Ignore means the user agreed.
+        Me.DialogResult = DialogResult.Ignore
         Me.Close()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Me.DialogResult = vbRetry
+        Me.DialogResult = DialogResult.Retry
         Me.Close()
     End Sub
 End Class

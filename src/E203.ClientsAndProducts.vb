@@ -192,18 +192,18 @@ Partial Public Class E203
         Dim args As New ArrayList
         ' Set once a WHERE clause exists, so the industry filter is joined with AND rather than a
         ' second WHERE.
-        Dim bln As Boolean = False
+        Dim hasWhere As Boolean = False
 
         If TextBox34.Text.Length <> 0 Then
             ' Each pattern is added together with its clause, which keeps args in placeholder
             ' order. Input "商事" becomes "%商事%", matched anywhere in the column.
             args.Add("%" & TextBox34.Text & "%")
             sql = sql & "WHERE 会社名 LIKE ? "
-            bln = True
+            hasWhere = True
         End If
         If TextBox33.Text.Length <> 0 Then
             args.Add("%" & TextBox33.Text & "%")
-            If bln Then
+            If hasWhere Then
                 sql = sql & "AND 業種 LIKE ? "
             Else
                 sql = sql & "WHERE 業種 LIKE ? "
@@ -217,7 +217,6 @@ Partial Public Class E203
         ' 取得処理実行
         Dim dataTable As DataTable
         Try
-            dataTable = New DataTable
             dataTable = AccessDB.GetDataset(sql, args)
             ' A Nothing result leaves the grid as it was.
             If Not dataTable Is Nothing Then

@@ -114,7 +114,6 @@ Public Class E204
                 Dim args As New ArrayList
                 args.Add(projectData.projectPk)
                 Try
-                    ret = New DataTable
                     ret = AccessDB.GetDataset(sql, args)
 
                     '取得できなかった場合の処理
@@ -187,7 +186,6 @@ Public Class E204
         Dim args As New ArrayList
         args.Add(projectData.projectPk)
         Try
-            ret = New DataTable
             ret = AccessDB.GetDataset(sql, args)
 
             '取得できなかった場合の処理
@@ -371,7 +369,6 @@ Public Class E204
                 ' saves and the proposal screens use this value.
                 sqlMaxPk = "SELECT MAX(pk) AS pk FROM project "
                 Try
-                    ret = New DataTable
                     ret = AccessDB.GetDataset(sqlMaxPk)
 
                     '取得できなかった場合の処理
@@ -464,7 +461,6 @@ Public Class E204
                                 Dim ret As DataTable
                                 sqlMaxPk = "SELECT MAX(pk) AS pk FROM business "
                                 Try
-                                    ret = New DataTable
                                     ret = AccessDB.GetDataset(sqlMaxPk)
 
                                     '取得できなかった場合の処理
@@ -908,7 +904,6 @@ Public Class E204
                         args.Add(projectData.projectPk)
                         Dim ret As DataTable
                         Try
-                            ret = New DataTable
                             ret = AccessDB.GetDataset(sql, args)
 
                             '取得できなかった場合の処理

@@ -107,7 +107,7 @@ Partial Public Class E206
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         ' Designer code can raise this event while the form is being built. The guard keeps the
         ' database and the dependent lists from being touched until loading is finished.
-        If (didLoad) Then 'When All Components And Controls Are Intilized
+        If (didLoad) Then 'When All Components And Controls Are Initialized
             getProposalItems()
             getScenarios()
             productTable.Clear()
@@ -259,7 +259,7 @@ Partial Public Class E206
 
                     For Each shp As PowerPoint.Shape In slide.Shapes
 
-                        '1st BigThing Image
+                        '1st Product Image
                         If shp.Name = "Rectangle 277" Then
                             Try
                                 Dim productObj As ProductData = CType(productTable(0), ProductData)
@@ -282,7 +282,7 @@ Partial Public Class E206
                                 Console.WriteLine(ex.Message)
                             End Try
                         ElseIf shp.Name = "Rectangle 278" Then
-                            'BigThing Image 2
+                            'Product Image 2
                             Try
                                 Dim productObj As ProductData = CType(productTable(1), ProductData)
                                 If (productObj IsNot Nothing) Then
@@ -297,7 +297,7 @@ Partial Public Class E206
                             End Try
 
                         ElseIf shp.Name = "Rectangle 279" Then
-                            'BigThing Image 3
+                            'Product Image 3
                             Try
                                 Dim productObj As ProductData = CType(productTable(2), ProductData)
                                 If (productObj IsNot Nothing) Then
@@ -493,7 +493,7 @@ Partial Public Class E206
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton18.CheckedChanged, RadioButton17.CheckedChanged, RadioButton16.CheckedChanged, RadioButton15.CheckedChanged, RadioButton14.CheckedChanged, RadioButton13.CheckedChanged, RadioButton12.CheckedChanged, RadioButton11.CheckedChanged, RadioButton10.CheckedChanged, RadioButton9.CheckedChanged, RadioButton8.CheckedChanged, RadioButton6.CheckedChanged, RadioButton5.CheckedChanged, RadioButton4.CheckedChanged, RadioButton3.CheckedChanged, RadioButton2.CheckedChanged, RadioButton7.CheckedChanged
         ' All eighteen radio buttons share this handler. CheckedChanged fires for the button being
         ' cleared as well as the one being set, so one click runs getScenarios and setItems twice.
-        If (didLoad) Then 'When All Components And Controls Are Intilized
+        If (didLoad) Then 'When All Components And Controls Are Initialized
             getScenarios()
 
             setItems()
