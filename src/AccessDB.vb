@@ -21,7 +21,7 @@ Public Class AccessDB
             myCon.ConnectionString = StaticProperties.connectionString
             myCon.Open()
 
-            '両メソッドへOON設定
+            'コマンドに接続を設定
             myCommand.Connection = myCon
 
             'コマンドはSQL文設定

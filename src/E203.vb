@@ -58,7 +58,7 @@ Partial Public Class E203
         ' Becomes True only when the employee table has at least one row. A failed connection or
         ' query leads to the login path.
         Dim employeeFlg As Boolean = False
-        ' データータベースに接続する            
+        ' データベースに接続する            
         If Not AccessDB.Connect Then
             MsgBox("DBの接続が失敗しました")
         Else
@@ -121,7 +121,7 @@ Partial Public Class E203
     ''' Only row 0 is read, so only one registered employee is expected.
     ''' </summary>
     Private Function getEmployeeData()
-        ' データータベースに接続する            
+        ' データベースに接続する            
         If Not AccessDB.Connect Then
             MsgBox("DBの接続が失敗しました")
         Else
@@ -276,7 +276,7 @@ Partial Public Class E203
     ''' </summary>
     Private Function searchProjectData(ByVal reload As Boolean) As Boolean
 
-        ' データータベースに接続する            
+        ' データベースに接続する            
         If Not AccessDB.Connect Then
             MsgBox("DBの接続が失敗しました")
         Else

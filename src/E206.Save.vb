@@ -1,10 +1,6 @@
 Partial Public Class E206
     Inherits System.Windows.Forms.Form
 
-    '提案シナリオ選択を保持するハッシュテーブル
-
-    '商品一覧を保持するハッシュテーブル
-
     ''' <summary>
     ''' Runs on every close. Yes saves, No closes without saving, Cancel keeps the window open. A
     ''' failed save keeps the window open too, so the edits are not lost.
